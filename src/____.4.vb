@@ -2893,8 +2893,8 @@ Err_HC_SrcAma:
             Return -1
         ElseIf ip > 0 Then
 
-            ' ReDim rArray(ip) gives ip+1 slots, 0 to ip. The loop fills 0 to ip-1.
-            ReDim rArray(ip)
+            ' One slot for each hit, 0 to ip-1.
+            ReDim rArray(ip - 1)
             For ilp = 0 To ip - 1
                 rArray(ilp) = ilp
             Next

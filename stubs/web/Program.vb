@@ -5,7 +5,8 @@
 '   GET  /posts                       every post it kept, in order (UTF-8 text)
 '   GET  www.dmm.co.jp/search/=/searchstr=KEY/…   the search page (EUC-JP)
 '   GET  www.dmm.co.jp/mono/dvd/-/detail/=/cid=ID/…   an item page (EUC-JP)
-' Usage: mono web.exe PORT   (reach it as http://127.0.0.1:PORT/… or through http_proxy=http://127.0.0.1:PORT)
+' Usage: mono web.exe PORT [PID]   (reach it as http://127.0.0.1:PORT/… or through http_proxy=http://127.0.0.1:PORT;
+'        with PID it ends by itself once that process, e.g. a test run, is gone)
 Imports System.Net
 Imports System.Security.Cryptography
 Imports System.Text.RegularExpressions
@@ -35,8 +36,8 @@ Module Program
     Private ReadOnly Utf8 As Encoding = New UTF8Encoding(False)
 
     Function Main(args As String()) As Integer
-        If args.Length <> 1 Then
-            Console.Error.WriteLine("usage: web.exe PORT")
+        If args.Length < 1 OrElse args.Length > 2 Then
+            Console.Error.WriteLine("usage: web.exe PORT [PID]")
             Return 2
         End If
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
@@ -50,6 +51,11 @@ Module Program
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://*:" & args(0) & "/")
         listener.Start()
+        If args.Length = 2 Then
+            Dim watcher As New Threading.Thread(Sub() WaitFor(Integer.Parse(args(1))))
+            watcher.IsBackground = True
+            watcher.Start()
+        End If
         Console.WriteLine("listening on " & args(0))
         Console.Out.Flush()
         Do
@@ -65,6 +71,19 @@ Module Program
             End Try
         Loop
     End Function
+
+    ' Ends this program once process pid has ended.
+    Private Sub WaitFor(pid As Integer)
+        Do
+            Threading.Thread.Sleep(1000)
+            Try
+                If Diagnostics.Process.GetProcessById(pid).HasExited Then Exit Do
+            Catch ex As ArgumentException
+                Exit Do
+            End Try
+        Loop
+        Environment.Exit(0)
+    End Sub
 
     ' Tab-separated lines; blank lines and lines starting with # are skipped.
     Private Function ReadData(file As String) As List(Of String())
@@ -288,7 +307,7 @@ Module Program
             Answer(ctx, 404, "text/html; charset=EUC-JP", EucJp.GetBytes("<html><body>ページが見つかりませんでした。</body></html>"))
             Return
         End If
-        Dim actor As String = "/mono/dvd/-/list/=/article=actress/name=" & HttpUtility.UrlEncode(it.Actor, Utf8) & "/"
+        Dim actor As String = "mono/dvd/-/list/=/article=actress/name=" & HttpUtility.UrlEncode(it.Actor, Utf8) & "/"
         DmmPage(ctx, it.Title,
             "<h1 id=""title"">" & Html(it.Title) & "</h1>" & vbLf &
             "<div id=""sample-video""><img src=""http://pics.dmm.co.jp/mono/movie/" & it.Image & """ alt=""" & Html(it.Title) & """></div>" & vbLf &

@@ -3,6 +3,9 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mono.Data.Sqlite
 
+' Every test works on the program's one DataDirectory and its module state, so tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' What the tests share: a fresh database for each test, the web stand-in, and an answer for the
 ''' message boxes the program shows.
@@ -19,9 +22,12 @@ Public Module Env
     Public Function NewDatabase() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "deeps-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
-        Dim psi As New ProcessStartInfo("sqlite3", """" & dir & "/deeps_data.mdb"" "".read " & AppDomain.CurrentDomain.BaseDirectory & "deeps_data.sql""")
-        psi.UseShellExecute = False
-        Process.Start(psi).WaitForExit()
+        Using cn As New SqliteConnection("Data Source=" & dir & "/deeps_data.mdb")
+            cn.Open()
+            Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "deeps_data.sql")), cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         記事作成.stCurrentDir = dir
         Return dir
@@ -69,12 +75,11 @@ Public Module Env
             While Not File.Exists(Path.Combine(dir.FullName, "stubs/web/bin/Debug/net48/web.exe"))
                 dir = dir.Parent
             End While
-            Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(dir.FullName, "stubs/web/bin/Debug/net48/web.exe") & """ " & webPort)
+            Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(dir.FullName, "stubs/web/bin/Debug/net48/web.exe") & """ " & webPort & " " & Process.GetCurrentProcess().Id)
             psi.UseShellExecute = False
             psi.RedirectStandardOutput = True
             web = Process.Start(psi)
             web.StandardOutput.ReadLine()
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() web.Kill()
         End If
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & webPort)
         Return webPort
