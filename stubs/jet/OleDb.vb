@@ -212,6 +212,10 @@ Namespace Global.System.Data.OleDb
                     dataTable.LoadDataRow(values, True)
                 Next
                 dataTable.EndLoadData()
+                ' Mono's DataGridView misses the rows of the reset that EndLoadData raises when it
+                ' comes while the grid holds only its new-row line; a change of the column list
+                ' makes the grid lay out its rows again.
+                dataTable.Columns.Remove(dataTable.Columns.Add())
                 Return rows.Rows.Count
             Finally
                 If Not wasOpen Then

@@ -7,8 +7,8 @@ Imports Mono.Data.Sqlite
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' What the tests share: a fresh database for each test, the web stand-in, and an answer for the
-''' message boxes the program shows.
+''' What the tests share: a fresh database for each test, the web stand-in, typing into screens, and
+''' an answer for the message boxes and file dialogs the program shows.
 ''' </summary>
 Public Module Env
 
@@ -34,7 +34,7 @@ Public Module Env
     End Function
 
     ''' <summary>
-    ''' Runs SQL with "?" values on the current test database and returns its rows.
+    ''' Runs SQL with "?" values on the current test database and returns its rows as text.
     ''' </summary>
     Public Function Sql(ByVal query As String, ByVal ParamArray values() As Object) As DataTable
         Using cn As New SqliteConnection("Data Source=" & CStr(AppDomain.CurrentDomain.GetData("DataDirectory")) & "/deeps_data.mdb")
@@ -51,7 +51,7 @@ Public Module Env
                     While reader.Read()
                         Dim row(reader.FieldCount - 1) As Object
                         For i As Integer = 0 To reader.FieldCount - 1
-                            row(i) = If(reader.IsDBNull(i), Nothing, Convert.ToString(reader.GetValue(i)))
+                            row(i) = If(reader.IsDBNull(i), Nothing, If(reader.GetDataTypeName(i) = "DATETIME", reader.GetString(i), Convert.ToString(reader.GetValue(i))))
                         Next
                         dt.Rows.Add(row)
                     End While
@@ -62,8 +62,45 @@ Public Module Env
     End Function
 
     ''' <summary>
+    ''' Types into a control as a person would and leaves it, so that its bound column takes the
+    ''' value.
+    ''' </summary>
+    Public Sub Type(ByVal c As Control, ByVal text As String)
+        c.Text = text
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A program that writes the arguments it is started with into opened.txt of the test folder,
+    ''' to stand for the browser or editor.
+    ''' </summary>
+    Public Function Opener() As String
+        Dim dir As String = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))
+        Dim script As String = Path.Combine(dir, "open.sh")
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$@"" > " & dir & "/opened.txt" & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        Return script
+    End Function
+
+    ''' <summary>
+    ''' What the opener was started with, waiting a little for it.
+    ''' </summary>
+    Public Function Opened() As String
+        Dim name As String = Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "opened.txt")
+        For i As Integer = 1 To 100
+            If File.Exists(name) AndAlso New FileInfo(name).Length > 0 Then
+                Return File.ReadAllText(name).Trim()
+            End If
+            Threading.Thread.Sleep(50)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' Starts the web stand-in once for the test run, sends the program's requests through it as
-    ''' http_proxy would, and returns its port.
+    ''' http_proxy would, and returns its port. The stand-in ends with the test run.
     ''' </summary>
     Public Function StartWeb() As Integer
         If web Is Nothing Then
@@ -86,8 +123,8 @@ Public Module Env
     End Function
 
     ''' <summary>
-    ''' Answers every message box the program shows with the given button, and collects their
-    ''' texts. Dispose stops answering.
+    ''' Answers every message box the program shows with the given button and collects their
+    ''' texts; a file dialog gets the given file typed in and is accepted. Dispose stops answering.
     ''' </summary>
     Public Class Answer
         Implements IDisposable
@@ -95,7 +132,7 @@ Public Module Env
         Public ReadOnly Texts As New List(Of String)
         Private ReadOnly timer As New Timer()
 
-        Public Sub New(Optional ByVal result As DialogResult = DialogResult.OK)
+        Public Sub New(Optional ByVal result As DialogResult = DialogResult.OK, Optional ByVal file As String = Nothing)
             timer.Interval = 50
             AddHandler timer.Tick,
                 Sub()
@@ -103,11 +140,27 @@ Public Module Env
                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                             Texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                             f.DialogResult = result
+                        ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                            FileNameBox(f).Text = file
+                            CType(f.AcceptButton, Button).PerformClick()
                         End If
                     Next
                 End Sub
             timer.Start()
         End Sub
+
+        Private Shared Function FileNameBox(ByVal parent As Control) As ComboBox
+            For Each c As Control In parent.Controls
+                If c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then
+                    Return c
+                End If
+                Dim inner As ComboBox = FileNameBox(c)
+                If inner IsNot Nothing Then
+                    Return inner
+                End If
+            Next
+            Return Nothing
+        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
             timer.Stop()
