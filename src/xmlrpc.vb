@@ -70,9 +70,7 @@ Module xmlrpc
                 My.Application.DoEvents()
 
                 If ds.Tables("IT_0600_投稿先").Rows(i)("ブログサービス") = "ライブドア" Then
-                    ' The Atom path posts AV_autoTitle and AV_autoKiji. The XML-RPC path below
-                    ' posts the form's title and text.
-                    If Atompost(ds.Tables("IT_0600_投稿先").Rows(i)("エンドポイント"), ds.Tables("IT_0600_投稿先").Rows(i)("ログインID"), ds.Tables("IT_0600_投稿先").Rows(i)("パスワード"), "", AV_autoTitle, AV_autoKiji, 1) = 0 Then
+                    If Atompost(ds.Tables("IT_0600_投稿先").Rows(i)("エンドポイント"), ds.Tables("IT_0600_投稿先").Rows(i)("ログインID"), ds.Tables("IT_0600_投稿先").Rows(i)("パスワード"), "", main.txt_title.Text, Replace(main.txt_kiji.Text, vbCrLf, "<BR>"), 1) = 0 Then
                         kusozero = kusozero + 1
                     Else
                         errnum = errnum + 1

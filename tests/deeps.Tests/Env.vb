@@ -123,6 +123,15 @@ Public Module Env
     End Function
 
     ''' <summary>
+    ''' The listing of every post the web stand-in took.
+    ''' </summary>
+    Public Function Posts() As String
+        Using wc As New WebClient() With {.Encoding = Text.Encoding.UTF8}
+            Return wc.DownloadString("http://127.0.0.1:" & webPort & "/posts")
+        End Using
+    End Function
+
+    ''' <summary>
     ''' Answers every message box the program shows with the given button and collects their
     ''' texts; a file dialog gets the given file typed in and is accepted. Dispose stops answering.
     ''' </summary>

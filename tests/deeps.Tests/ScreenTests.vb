@@ -69,7 +69,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub 投稿先一覧ExportsImportsAndDeletesTargets()
         Env.Sql("INSERT INTO IT_0600_投稿先 (区分, 名称, ブログサービス, エンドポイント, ブログID, ログインID, パスワード, URL, 記事テンプレートID, 投稿間隔, 開始時間, キーワード, 予定日時, リンク区分, リンク件数, 自動投稿, 邦洋区分) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?), (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
-                "A", "ブログ一", "MT", "http://x/rpc", "1", "alice", "pw", "http://a/", 1, 2, 9, "海", "2026/12/14 07:05:03", "L", 3, 1, 0,
+                "A", "ブログ一", "MT", "http://x/rpc", "1", "alice", "pw", "http://a/", 1, 2, 9, "海", "2027/12/14 07:05:03", "L", 3, 1, 0,
                 "B", "ブログ二", "ライブドア", "http://y/atom", "", "bob", "pw2", "http://b/", 2, 5, 0, "山", "2026/11/01 23:00:00", "M", 0, 0, 1)
         Dim f As 投稿先一覧 = MyProject.Forms.投稿先一覧
         OpenGrid(f, f.IT_0600_投稿先DataGridView)

@@ -10,12 +10,6 @@ Public Class WebTests
     Private Const Item1 As String = "http://www.dmm.co.jp/mono/dvd/-/detail/=/cid=abc001/aff-001"
     Private Const Item2 As String = "http://www.dmm.co.jp/mono/dvd/-/detail/=/cid=abc002/aff-001"
 
-    Private Shared Function Listing(ByVal port As Integer) As String
-        Using wc As New WebClient() With {.Encoding = Encoding.UTF8}
-            Return wc.DownloadString("http://127.0.0.1:" & port & "/posts")
-        End Using
-    End Function
-
     Private Shared Function Client(ByVal port As Integer) As Proxtnomal
         Dim c As Proxtnomal = CookComputing.XmlRpc.XmlRpcProxyGen.Create(GetType(Proxtnomal))
         c.Url = "http://127.0.0.1:" & port & "/xmlrpc"
@@ -44,8 +38,8 @@ Public Class WebTests
         Dim title As String = "atom " & Guid.NewGuid().ToString("N")
         Assert.Equal(0L, xmlrpc.Atompost("http://127.0.0.1:" & port & "/atom", "alice", "secret1", "", title, "<p>本文 & 続き</p>", 1))
         Assert.Equal(-1L, xmlrpc.Atompost("http://127.0.0.1:" & port & "/atom", "alice", "wrong", "", title & " bad", "x", 1))
-        Assert.Contains("account: alice" & vbLf & "title: " & title & vbLf & "<p>本文 & 続き</p>" & vbLf, Listing(port))
-        Assert.DoesNotContain(title & " bad", Listing(port))
+        Assert.Contains("account: alice" & vbLf & "title: " & title & vbLf & "<p>本文 & 続き</p>" & vbLf, Env.Posts())
+        Assert.DoesNotContain(title & " bad", Env.Posts())
     End Sub
 
     <Fact>
@@ -53,7 +47,7 @@ Public Class WebTests
         Dim port As Integer = Env.StartWeb()
         Dim p As content = Post("rpc " & Guid.NewGuid().ToString("N"))
         Assert.True(Integer.Parse(Client(port).newPost("1", "bob", "b0bpass", p, True)) > 0)
-        Assert.Contains("account: bob" & vbLf & "title: " & p.title & vbLf & p.description & vbLf, Listing(port))
+        Assert.Contains("account: bob" & vbLf & "title: " & p.title & vbLf & p.description & vbLf, Env.Posts())
     End Sub
 
     <Fact>
@@ -62,7 +56,7 @@ Public Class WebTests
         Dim p As content = Post("rpc " & Guid.NewGuid().ToString("N"))
         Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Function() Client(port).newPost("1", "bob", "nope", p, True))
         Assert.Equal("Invalid login: wrong username or password", ex.Message)
-        Assert.DoesNotContain(p.title, Listing(port))
+        Assert.DoesNotContain(p.title, Env.Posts())
     End Sub
 
     <Fact>
