@@ -34,7 +34,7 @@ Public Class JetTests
     <Fact>
     Public Sub LikeWithBracketsMatchesAsJet()
         Env.NewDatabase()
-        Env.Sql("INSERT INTO IT_0100_WEBサービスアカウント (サービス名) VALUES ('AmazonXUS')")
+        Env.Sql("INSERT INTO IT_0100_WEBサービスアカウント (サービス名) VALUES (?)", "AmazonXUS")
         Assert.Equal(1, Fill(Mdb, "Select * From IT_0100_WEBサービスアカウント Where [サービス名] Like 'Amazon_US'").Rows.Count)
         Assert.Equal(7, Fill(Mdb, "Select * From IT_0100_WEBサービスアカウント Where [サービス名] Like 'Amazon*'").Rows.Count)
     End Sub
@@ -42,7 +42,7 @@ Public Class JetTests
     <Fact>
     Public Sub TrueAndFalseMatchYesNoColumns()
         Env.NewDatabase()
-        Env.Sql("INSERT INTO IT_0900_自動挿入文章 (邦洋区分, 挿入文) VALUES (1, '邦＜キーワード＞'), (0, '洋＜キーワード＞')")
+        Env.Sql("INSERT INTO IT_0900_自動挿入文章 (邦洋区分, 挿入文) VALUES (?, ?), (?, ?)", 1, "邦＜キーワード＞", 0, "洋＜キーワード＞")
         Assert.Equal(0L, 記事作成.HC_GetRmoji("犬", 1))
         Assert.Equal("邦犬", 記事作成.AV_sorce_str)
         Assert.Equal(0L, 記事作成.HC_GetRmoji("犬", 0))
@@ -52,8 +52,8 @@ Public Class JetTests
     <Fact>
     Public Sub ModAndCountPickOneGroupOfLinks()
         Env.NewDatabase()
-        Env.Sql("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 250) " &
-                "INSERT INTO IT_2000_サイト (区分, URL, タイトル) SELECT 'A', 'http://s/' || i, i FROM n")
+        Env.Sql("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < ?) " &
+                "INSERT INTO IT_2000_サイト (区分, URL, タイトル) SELECT ?, ? || i, i FROM n", 250, "A", "http://s/")
         リンク作成.HC_MakeLink("A", 5)
         Dim ids = RegularExpressions.Regex.Matches(リンク作成.AV_rndlink, ">(\d+)</A>").Cast(Of RegularExpressions.Match)().Select(Function(m) CInt(m.Groups(1).Value) Mod 2)
         Assert.Equal(5, ids.Count())
@@ -63,7 +63,7 @@ Public Class JetTests
     <Fact>
     Public Sub TableQualifiedSetColumnIsUpdated()
         Env.NewDatabase()
-        Env.Sql("INSERT INTO IT_0600_投稿先 (名称) VALUES ('ブログ')")
+        Env.Sql("INSERT INTO IT_0600_投稿先 (名称) VALUES (?)", "ブログ")
         記事作成.MC_UpdateErrnum(1)
         記事作成.MC_UpdateErrnum(1)
         Assert.Equal("2", Env.Sql("SELECT エラー回数 FROM IT_0600_投稿先").Rows(0)(0))
@@ -72,8 +72,8 @@ Public Class JetTests
     <Fact>
     Public Sub DateLiteralSelectsDueTargets()
         Env.NewDatabase()
-        Env.Sql("INSERT INTO IT_0600_投稿先 (名称, 予定日時, 自動投稿, 投稿間隔) VALUES " &
-                "('due', '2020/01/01 00:00:00', 1, 24), ('later', '2099/01/01 00:00:00', 1, 24), ('off', '2020/01/01 00:00:00', 0, 24)")
+        Env.Sql("INSERT INTO IT_0600_投稿先 (名称, 予定日時, 自動投稿, 投稿間隔) VALUES (?, ?, ?, ?), (?, ?, ?, ?), (?, ?, ?, ?)",
+                "due", "2020/01/01 00:00:00", 1, 24, "later", "2099/01/01 00:00:00", 1, 24, "off", "2020/01/01 00:00:00", 0, 24)
         xmlrpc.HC_BlogPost2()
         Dim log As DataTable = Fill(Mdb, "SELECT * FROM IQ_1000_投稿結果")
         Assert.Single(log.Rows)
@@ -88,8 +88,8 @@ Public Class JetTests
         Env.NewDatabase()
         Dim cn As Object = Stand("OleDbConnection", Mdb)
         cn.Open()
-        Command(cn, "INSERT INTO IT_1000_投稿ログ (投稿状態) VALUES ('成功')").ExecuteNonQuery()
-        Command(cn, "INSERT INTO IT_1000_投稿ログ (投稿状態) VALUES ('失敗')").ExecuteNonQuery()
+        Command(cn, "INSERT INTO IT_1000_投稿ログ (投稿状態) VALUES (?)", "成功").ExecuteNonQuery()
+        Command(cn, "INSERT INTO IT_1000_投稿ログ (投稿状態) VALUES (?)", "失敗").ExecuteNonQuery()
         Assert.Equal(2, Command(cn, "SELECT @@IDENTITY;").ExecuteScalar())
         Assert.Equal(2, Command(cn, "DELETE * From IT_1000_投稿ログ;").ExecuteNonQuery())
         cn.Close()
@@ -99,7 +99,7 @@ Public Class JetTests
     <Fact>
     Public Sub DatesAreTextInTheFileAndDatesWhenRead()
         Env.NewDatabase()
-        Env.Sql("INSERT INTO IT_0600_投稿先 (名称) VALUES ('ブログ')")
+        Env.Sql("INSERT INTO IT_0600_投稿先 (名称) VALUES (?)", "ブログ")
         Dim cn As Object = Stand("OleDbConnection", Mdb)
         cn.Open()
         Dim sql As String = "Insert Into IT_1000_投稿ログ (投稿先ID, 投稿日時, 投稿状態) Values (?, ?, ?)"

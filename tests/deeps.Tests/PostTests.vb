@@ -24,8 +24,8 @@ Public Class PostTests
     ''' </summary>
     Private Sub Target(ByVal kubun As String, ByVal name As String, ByVal service As String, ByVal login As String, ByVal password As String, ByVal columns As String, ByVal ParamArray values() As Object)
         Dim endpoint As String = "http://127.0.0.1:" & port & If(service = "ライブドア", "/atom", "/xmlrpc")
-        Env.Sql("INSERT INTO IT_0600_投稿先 (区分, 名称, ブログサービス, エンドポイント, ブログID, ログインID, パスワード" & columns & ") VALUES (?, ?, ?, ?, '1', ?, ?" & String.Concat(values.Select(Function(v) ", ?")) & ")",
-                New Object() {kubun, name, service, endpoint, login, password}.Concat(values).ToArray())
+        Env.Sql("INSERT INTO IT_0600_投稿先 (区分, 名称, ブログサービス, エンドポイント, ブログID, ログインID, パスワード" & columns & ") VALUES (?, ?, ?, ?, ?, ?, ?" & String.Concat(values.Select(Function(v) ", ?")) & ")",
+                New Object() {kubun, name, service, endpoint, "1", login, password}.Concat(values).ToArray())
     End Sub
 
     Private Function Arrived(ByVal account As String, ByVal body As String) As Boolean

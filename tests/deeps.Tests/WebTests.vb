@@ -27,7 +27,7 @@ Public Class WebTests
     ''' <summary>A database whose DMM affiliate ID is aff-001 and whose DMM style shows title and URL.</summary>
     Private Shared Sub DmmDatabase()
         Env.NewDatabase()
-        Env.Sql("UPDATE IT_0100_WEBサービスアカウント SET アカウント=? WHERE サービス名='DMMアフィリエイトID'", "aff-001")
+        Env.Sql("UPDATE IT_0100_WEBサービスアカウント SET アカウント=? WHERE サービス名=?", "aff-001", "DMMアフィリエイトID")
         Env.Sql("UPDATE IT_0500_オプション SET DMMスタイル=?", "[＜タイトル＞|＜ＵＲＬ＞]")
         Env.StartWeb()
     End Sub
