@@ -66,7 +66,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub PreviewWritesKijiHtmAndShowsIt()
+    Public Sub PreviewAndEditorOpenKijiHtm()
         Dim dir As String = Env.NewDatabase()
         Dim f As main = MyProject.Forms.main
         f.Show()
@@ -76,6 +76,10 @@ Public Class MainTests
             Assert.Contains("<b>プレビュー本文</b>", File.ReadAllText(Path.Combine(dir, "kiji.htm")))
             Assert.True(MyProject.Forms.記事プレビュー.Visible)
             MyProject.Forms.記事プレビュー.Close()
+            ' The editor command opens kiji.htm in the options' editor.
+            記事作成.AV_editor = Env.Opener()
+            f.cmd_edit.PerformClick()
+            Assert.Equal(dir & "\kiji.htm", Env.Opened())
         Finally
             f.Close()
         End Try
