@@ -1,7 +1,8 @@
 -- Schema of deeps_data.mdb, a SQLite file that the Jet stand-in (stubs/jet) opens in place of the
 -- Access database. Tables and column types follow the typed DataSet (deeps_dataDataSet):
 -- Integer -> INTEGER, String -> TEXT, Date -> DATETIME (kept as 'yyyy/MM/dd HH:mm:ss' text),
--- Boolean -> BOOLEAN (kept as 1/0). Made by: sqlite3 deeps_data.mdb < deeps_data.sql
+-- Boolean -> BOOLEAN (kept as 1/0, and 0 where an insert or update gives it nothing or Null, as an
+-- Access Yes/No column holds No). Made by: sqlite3 deeps_data.mdb < deeps_data.sql
 
 CREATE TABLE IT_0100_WEBサービスアカウント (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -58,14 +59,14 @@ CREATE TABLE IT_0600_投稿先 (
     予定日時 DATETIME,
     リンク区分 TEXT,
     リンク件数 INTEGER,
-    自動投稿 BOOLEAN,
-    邦洋区分 BOOLEAN,
+    自動投稿 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    邦洋区分 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     エラー回数 INTEGER,
-    シナリオランダム BOOLEAN,
+    シナリオランダム BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     シナリオID INTEGER,
-    シナリオタイトル BOOLEAN,
+    シナリオタイトル BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     シナリオNo INTEGER,
-    シナリオ連続 BOOLEAN,
+    シナリオ連続 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     除外キーワード TEXT,
     DMM区分 TEXT
 );
@@ -78,13 +79,13 @@ CREATE TABLE IT_0700_記事テンプレート (
 
 CREATE TABLE IT_0800_自動作成タイトル文字 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
-    邦洋区分 BOOLEAN,
+    邦洋区分 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     追加文字 TEXT
 );
 
 CREATE TABLE IT_0900_自動挿入文章 (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
-    邦洋区分 BOOLEAN,
+    邦洋区分 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     挿入文 TEXT
 );
 
@@ -146,7 +147,7 @@ CREATE TABLE ST_1100_記事 (
     日付 DATETIME,
     キーワード TEXT,
     カテゴリ TEXT,
-    改行 BOOLEAN
+    改行 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 
 CREATE TABLE USYS_T01_パスワード (

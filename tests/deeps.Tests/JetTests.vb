@@ -120,7 +120,7 @@ Public Class JetTests
         Dim cn As Object = Stand("OleDbConnection", Mdb)
         cn.Open()
         Command(cn, "INSERT INTO IT_0600_投稿先 ( 区分,名称,記事テンプレートID,開始時間,予定日時,自動投稿,邦洋区分 ) Values (?, ?, ?, ?, ?, ?, ?)",
-                "A", "ブログ", "3", "", "2026/12/14 17:20:15", "True", "False").ExecuteNonQuery()
+                "A", "ブログ", "3", "", "2026/12/14 17:20:15", "True", "").ExecuteNonQuery()
         cn.Close()
         Dim row As DataRow = Env.Sql("SELECT typeof(記事テンプレートID), 開始時間 IS NULL, CAST(予定日時 AS TEXT), 自動投稿 + 0, 邦洋区分 + 0 FROM IT_0600_投稿先").Rows(0)
         Assert.Equal({"integer", "1", "2026/12/14 17:20:15", "1", "0"}, row.ItemArray)

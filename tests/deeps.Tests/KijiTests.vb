@@ -14,8 +14,8 @@ Public Class KijiTests
     Public Sub New()
         Env.NewDatabase()
         Env.Sql("UPDATE IT_0100_WEBサービスアカウント SET アカウント=? WHERE サービス名=?", "aff-001", "DMMアフィリエイトID")
-        Env.Sql("INSERT INTO IT_0800_自動作成タイトル文字 (邦洋区分, 追加文字) VALUES (?, ?)", False, title & "＜キーワード＞")
-        Env.Sql("INSERT INTO IT_0900_自動挿入文章 (邦洋区分, 挿入文) VALUES (?, ?)", False, "＜キーワード＞の話です。")
+        Env.Sql("INSERT INTO IT_0800_自動作成タイトル文字 (追加文字) VALUES (?)", title & "＜キーワード＞")
+        Env.Sql("INSERT INTO IT_0900_自動挿入文章 (挿入文) VALUES (?)", "＜キーワード＞の話です。")
         For i As Integer = 1 To 3
             Env.Sql("INSERT INTO IT_2000_サイト (区分, URL, タイトル) VALUES (?, ?, ?)", "L", "http://link/" & i, "リンク" & i)
         Next
@@ -23,8 +23,8 @@ Public Class KijiTests
     End Sub
 
     Private Sub Target(ByVal keyword As String)
-        Env.Sql("INSERT INTO IT_0600_投稿先 (名称, ブログサービス, エンドポイント, ブログID, ログインID, パスワード, 記事テンプレートID, 予定日時, 自動投稿, 投稿間隔, 邦洋区分, キーワード, リンク区分, リンク件数, DMM区分) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
-                "自動", "WordPress", "http://127.0.0.1:" & port & "/xmlrpc", "1", "alice", "secret1", 1, "2020/01/01 00:00:00", True, 1, False, keyword, "L", 2, "all")
+        Env.Sql("INSERT INTO IT_0600_投稿先 (名称, ブログサービス, エンドポイント, ブログID, ログインID, パスワード, 記事テンプレートID, 予定日時, 自動投稿, 投稿間隔, キーワード, リンク区分, リンク件数, DMM区分) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+                "自動", "WordPress", "http://127.0.0.1:" & port & "/xmlrpc", "1", "alice", "secret1", 1, "2020/01/01 00:00:00", True, 1, keyword, "L", 2, "all")
     End Sub
 
     <Fact>
@@ -39,6 +39,7 @@ Public Class KijiTests
         Assert.Contains("<a href=""http://www.dmm.co.jp/mono/dvd/-/list/=/article=actress/name=%e9%9d%92%e7%a9%ba%e3%81%bf%e3%81%a9%e3%82%8a/aff-001"" target=""_blank"">青空みどり</a>", post)
         Assert.Contains("海辺の町を走るドライブの記録。<br>全編ロケ撮影。", post)
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(post.Split({"--- post"}, StringSplitOptions.None)(0), "<A href=""http://link/").Count)
+        Assert.Equal("成功", Env.Sql("SELECT 投稿状態 FROM IT_1000_投稿ログ").Rows(0)(0))
     End Sub
 
     <Fact>

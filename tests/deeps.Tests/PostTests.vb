@@ -111,13 +111,13 @@ Public Class PostTests
     <Fact>
     Public Sub AutoPostLogsReschedulesAndCountsErrors()
         Env.Sql("INSERT INTO IT_0700_記事テンプレート (名称, 記事設定) VALUES (?, ?)", "t", "本文")
-        Env.Sql("INSERT INTO IT_0800_自動作成タイトル文字 (邦洋区分, 追加文字) VALUES (?, ?)", False, title & "＜キーワード＞")
-        Dim columns As String = ", 記事テンプレートID, 予定日時, 自動投稿, 投稿間隔, 邦洋区分, キーワード"
-        Target("A", "成功先", "WordPress", "alice", "secret1", columns, 1, "2020/01/01 00:00:00", True, 2, False, "海")
-        Target("A", "ライブ", "ライブドア", "bob", "b0bpass", columns, 1, "2020/01/01 00:00:00", True, 2, False, "川")
-        Target("A", "誤り", "WordPress", "bob", "wrong", columns, 1, "2020/01/01 00:00:00", True, 2, False, "山")
-        Target("A", "語なし", "WordPress", "alice", "secret1", columns, 1, "2020/01/01 00:00:00", True, 2, False, Nothing)
-        Target("A", "予定前", "WordPress", "alice", "secret1", columns, 1, "2099/01/01 00:00:00", True, 2, False, "空")
+        Env.Sql("INSERT INTO IT_0800_自動作成タイトル文字 (追加文字) VALUES (?)", title & "＜キーワード＞")
+        Dim columns As String = ", 記事テンプレートID, 予定日時, 自動投稿, 投稿間隔, キーワード"
+        Target("A", "成功先", "WordPress", "alice", "secret1", columns, 1, "2020/01/01 00:00:00", True, 2, "海")
+        Target("A", "ライブ", "ライブドア", "bob", "b0bpass", columns, 1, "2020/01/01 00:00:00", True, 2, "川")
+        Target("A", "誤り", "WordPress", "bob", "wrong", columns, 1, "2020/01/01 00:00:00", True, 2, "山")
+        Target("A", "語なし", "WordPress", "alice", "secret1", columns, 1, "2020/01/01 00:00:00", True, 2, Nothing)
+        Target("A", "予定前", "WordPress", "alice", "secret1", columns, 1, "2099/01/01 00:00:00", True, 2, "空")
         Dim started As Date = Now
         ' The main window starts the 10-minute timer, whose first round runs at once.
         m.Show()
