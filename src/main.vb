@@ -92,15 +92,15 @@ Public Class main
     Private Sub cmd_preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_preview.Click
         HC_KijiSet()
         記事プレビュー.Show()
-        記事プレビュー.WebBrowser1.Navigate(stCurrentDir & "\kiji.htm")
+        記事プレビュー.WebBrowser1.Navigate(IO.Path.Combine(stCurrentDir, "kiji.htm"))
     End Sub
 
     Private Sub cmd_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_edit.Click
         HC_KijiSet()
         If AV_editor = "" Then
-            Process.Start(stCurrentDir & "\kiji.htm")
+            Process.Start(IO.Path.Combine(stCurrentDir, "kiji.htm"))
         Else
-            Shell(Chr(34) & AV_editor & Chr(34) & " " & Chr(34) & stCurrentDir & "\kiji.htm" & Chr(34), AppWinStyle.NormalFocus)
+            Shell(Chr(34) & AV_editor & Chr(34) & " " & Chr(34) & IO.Path.Combine(stCurrentDir, "kiji.htm") & Chr(34), AppWinStyle.NormalFocus)
         End If
     End Sub
 

@@ -76,10 +76,12 @@ Public Class MainTests
             Assert.Contains("<b>プレビュー本文</b>", File.ReadAllText(Path.Combine(dir, "kiji.htm")))
             Assert.True(MyProject.Forms.記事プレビュー.Visible)
             MyProject.Forms.記事プレビュー.Close()
-            ' The editor command opens kiji.htm in the options' editor.
+            ' The editor command opens the kiji.htm just written in the options' editor.
             記事作成.AV_editor = Env.Opener()
+            f.txt_kiji.Text = "<b>編集本文</b>"
             f.cmd_edit.PerformClick()
-            Assert.Equal(dir & "\kiji.htm", Env.Opened())
+            Assert.Equal(Path.Combine(dir, "kiji.htm"), Env.Opened())
+            Assert.Contains("<b>編集本文</b>", File.ReadAllText(Env.Opened()))
         Finally
             f.Close()
         End Try
