@@ -51,6 +51,9 @@ Namespace deeps_dataDataSetTableAdapters
                             cmd.CommandText = "DELETE FROM [" & Me.TableName & "] WHERE [ID]=?"
                             cmd.Parameters.AddWithValue("?", row(key, DataRowVersion.Original))
                             cmd.ExecuteNonQuery()
+                        ElseIf state = DataViewRowState.Added AndAlso cols.All(Function(c) c Is key OrElse IsDBNull(row(c)) OrElse Equals(row(c), "") OrElse Equals(row(c), c.DefaultValue)) Then
+                            ' Nobody typed in this row: Mono's grid starts it by itself. It stays unsaved.
+                            Continue For
                         ElseIf state = DataViewRowState.Added Then
                             cmd.CommandText = "INSERT INTO [" & Me.TableName & "] (" & names & ") VALUES (" & marks & ")"
                             For Each col As DataColumn In cols
@@ -71,13 +74,13 @@ Namespace deeps_dataDataSetTableAdapters
                             cmd.Parameters.AddWithValue("?", row(key))
                             cmd.ExecuteNonQuery()
                         End If
+                        row.AcceptChanges()
                         count = count + 1
                     Next
                 Next
             Finally
                 Me.Connection.Close()
             End Try
-            dataTable.AcceptChanges()
             Return count
         End Function
     End Class

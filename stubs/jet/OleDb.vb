@@ -211,11 +211,12 @@ Namespace Global.System.Data.OleDb
                     Next
                     dataTable.LoadDataRow(values, True)
                 Next
-                dataTable.EndLoadData()
                 ' Mono's DataGridView misses the rows of the reset that EndLoadData raises when it
-                ' comes while the grid holds only its new-row line; a change of the column list
-                ' makes the grid lay out its rows again.
+                ' comes while the grid holds only its new-row line, and starts a row of its own
+                ' there. A change of the column list while the load is open makes the grid lay out
+                ' the filled rows first, so the reset lands on a real row.
                 dataTable.Columns.Remove(dataTable.Columns.Add())
+                dataTable.EndLoadData()
                 Return rows.Rows.Count
             Finally
                 If Not wasOpen Then

@@ -21,16 +21,18 @@ Public Class ScreenTests
     End Sub
 
     ''' <summary>
-    ''' Opens a grid screen without the grid's new-row line: Mono's DataGridView starts a new row
-    ''' of its own whenever its list fills while that line is shown.
+    ''' Clicks a cell of the grid's new-row line, types the text and leaves the cell.
     ''' </summary>
-    Private Shared Sub OpenGrid(ByVal f As Form, ByVal grid As DataGridView)
-        grid.AllowUserToAddRows = False
-        f.Show()
+    Private Shared Sub TypeNewRow(ByVal grid As DataGridView, ByVal column As Integer, ByVal text As String)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
     End Sub
 
     Private Shared Function Column(ByVal table As DataTable, ByVal name As String) As String()
-        Return table.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(name))).ToArray()
+        Return table.Rows.Cast(Of DataRow).Select(Function(r) r(name).ToString()).ToArray()
     End Function
 
     <Fact>
@@ -72,7 +74,7 @@ Public Class ScreenTests
                 "A", "ブログ一", "MT", "http://x/rpc", "1", "alice", "pw", "http://a/", 1, 2, 9, "海", "2027/12/14 07:05:03", "L", 3, 1, 0,
                 "B", "ブログ二", "ライブドア", "http://y/atom", "", "bob", "pw2", "http://b/", 2, 5, 0, "山", "2026/11/01 23:00:00", "M", 0, 0, 1)
         Dim f As 投稿先一覧 = MyProject.Forms.投稿先一覧
-        OpenGrid(f, f.IT_0600_投稿先DataGridView)
+        f.Show()
         f.IT_0600_投稿先DataGridView.Rows(0).Cells(1).Value = "A2"
         f.IT_0600_投稿先BindingNavigatorSaveItem.PerformClick()
         Dim before As DataTable = Env.Sql("SELECT 区分, 名称, ブログサービス, エンドポイント, ブログID, ログインID, パスワード, URL, 記事テンプレートID, 投稿間隔, 開始時間, キーワード, 予定日時, リンク区分, リンク件数, 自動投稿, 邦洋区分 FROM IT_0600_投稿先 ORDER BY ID")
@@ -102,10 +104,12 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub リンクサイトSavesImportsAndDeletesSites()
+        Env.Sql("INSERT INTO IT_2000_サイト (区分, URL) VALUES (?, ?), (?, ?)", "手入力", "http://hand/", "手入力", "http://hand/2")
         Dim f As リンクサイト = MyProject.Forms.リンクサイト
-        OpenGrid(f, f.IT_2000_サイトDataGridView)
-        f.deeps_dataDataSet.IT_2000_サイト.AddIT_2000_サイトRow("手入力", "http://hand/", "", "")
+        f.Show()
+        ' Opened on saved rows and saved, the table keeps just those rows.
         f.IT_2000_サイトBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(2, Env.Sql("SELECT * FROM IT_2000_サイト").Rows.Count)
         Assert.Equal({"手入力"}, m.cmb_linkkubun.Items.Cast(Of String))
 
         Dim csv As String = Path.Combine(dir, "import.csv")
@@ -115,8 +119,8 @@ Public Class ScreenTests
             Assert.Empty(answer.Texts)
         End Using
         Dim sites As DataTable = Env.Sql("SELECT 区分, URL, タイトル, キーワード FROM IT_2000_サイト ORDER BY ID")
-        Assert.Equal({"http://hand/", "http://n/1", "http://n/2"}, Column(sites, "URL"))
-        Assert.Equal("ニュース, 一", sites.Rows(1)("タイトル"))
+        Assert.Equal({"http://hand/", "http://hand/2", "http://n/1", "http://n/2"}, Column(sites, "URL"))
+        Assert.Equal("ニュース, 一", sites.Rows(2)("タイトル"))
         Assert.Equal({"ニュース", "手入力"}, m.cmb_linkkubun.Items.Cast(Of String))
 
         File.WriteAllLines(csv, {"区分,http://short/,題"}, Text.Encoding.GetEncoding("shift_jis"))
@@ -150,21 +154,21 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
-    Public Sub 自動作成タイトルAnd自動挿入文章SaveNewRowsTwice()
+    Public Sub 自動作成タイトルAnd自動挿入文章SaveTypedAndDeletedRows()
         Dim t As 自動作成タイトル = MyProject.Forms.自動作成タイトル
-        OpenGrid(t, t.IT_0800_自動作成タイトル文字DataGridView)
-        Dim title As DataRow = t.deeps_dataDataSet.IT_0800_自動作成タイトル文字.AddIT_0800_自動作成タイトル文字Row(False, "＜キーワード＞の話")
+        t.Show()
+        TypeNewRow(t.IT_0800_自動作成タイトル文字DataGridView, 0, "＜キーワード＞の話")
         t.IT_0800_自動作成タイトル文字BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"＜キーワード＞の話"}, Column(Env.Sql("SELECT 追加文字 FROM IT_0800_自動作成タイトル文字"), "追加文字"))
         ' The new row took its ID from the database, so the second save updates it.
-        title("追加文字") = "＜キーワード＞の新しい話"
+        t.deeps_dataDataSet.IT_0800_自動作成タイトル文字.First(Function(r) r.ID > 0).追加文字 = "＜キーワード＞の新しい話"
         t.IT_0800_自動作成タイトル文字BindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"＜キーワード＞の新しい話"}, Column(Env.Sql("SELECT 追加文字 FROM IT_0800_自動作成タイトル文字"), "追加文字"))
 
         Dim s As 自動挿入文章 = MyProject.Forms.自動挿入文章
-        OpenGrid(s, s.IT_0900_自動挿入文章DataGridView)
-        s.deeps_dataDataSet.IT_0900_自動挿入文章.AddIT_0900_自動挿入文章Row(True, "＜キーワード＞です。")
-        s.IT_0900_自動挿入文章BindingNavigatorSaveItem.PerformClick()
-        s.IT_0900_自動挿入文章BindingSource.RemoveCurrent()
+        Env.Sql("INSERT INTO IT_0900_自動挿入文章 (挿入文) VALUES (?)", "＜キーワード＞です。")
+        s.Show()
+        s.BindingNavigatorDeleteItem.PerformClick()
         s.IT_0900_自動挿入文章BindingNavigatorSaveItem.PerformClick()
         Assert.Equal(0, Env.Sql("SELECT * FROM IT_0900_自動挿入文章").Rows.Count)
     End Sub
@@ -206,7 +210,7 @@ Public Class ScreenTests
         Env.Sql("INSERT INTO IT_0600_投稿先 (名称) VALUES (?)", "ブログ一")
         Env.Sql("INSERT INTO IT_1000_投稿ログ (投稿先ID, 投稿日時, 投稿状態) VALUES (1, ?, ?)", "2026/12/14 07:05:03", "成功")
         Dim f As 投稿結果 = MyProject.Forms.投稿結果
-        OpenGrid(f, f.IQ_1000_投稿結果DataGridView)
+        f.Show()
         Dim row As deeps_dataDataSet.IQ_1000_投稿結果Row = f.deeps_dataDataSet.IQ_1000_投稿結果(0)
         Assert.Equal("ブログ一", row.名称)
         Assert.Equal(#12/14/2026 7:05:03 AM#, row.投稿日時)
