@@ -74,13 +74,18 @@ Namespace deeps_dataDataSetTableAdapters
                             cmd.Parameters.AddWithValue("?", row(key))
                             cmd.ExecuteNonQuery()
                         End If
-                        row.AcceptChanges()
                         count = count + 1
                     Next
                 Next
             Finally
                 Me.Connection.Close()
             End Try
+            dataTable.AcceptChanges()
+            ' A row that still holds its temporary ID was not saved, even if the grid touched it meanwhile: it stays new.
+            For Each row As DataRow In dataTable.Select("ID < 0")
+                row.AcceptChanges()
+                row.SetAdded()
+            Next
             Return count
         End Function
     End Class

@@ -60,6 +60,8 @@ Public Class ScreenTests
         Dim saved As DataTable = Env.Sql("SELECT * FROM IT_0600_投稿先 ORDER BY ID")
         Assert.Equal({"blog1", "blog2改", "blog3"}, Column(saved, "名称"))
         Assert.Equal(service("エンドポイント"), saved.Rows(2)("エンドポイント"))
+        ' The ID box shows the ID the database gave, which テスト投稿 reads.
+        Assert.Equal(saved.Rows(2)("ID").ToString(), f.ID.Text)
         Assert.Equal({"A", "B", "C"}, m.cmb_kubun.Items.Cast(Of String))
         ' The URL button opens the target's site in the options' browser.
         f.BindingNavigatorMoveFirstItem.PerformClick()
@@ -164,6 +166,13 @@ Public Class ScreenTests
         t.deeps_dataDataSet.IT_0800_自動作成タイトル文字.First(Function(r) r.ID > 0).追加文字 = "＜キーワード＞の新しい話"
         t.IT_0800_自動作成タイトル文字BindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"＜キーワード＞の新しい話"}, Column(Env.Sql("SELECT 追加文字 FROM IT_0800_自動作成タイトル文字"), "追加文字"))
+        ' A row the grid starts by itself, on a click into the new-row line, keeps its temporary ID and
+        ' stays new through a save, so what reaches it later is inserted at the next.
+        t.IT_0800_自動作成タイトル文字DataGridView.CurrentCell = t.IT_0800_自動作成タイトル文字DataGridView.Rows(t.IT_0800_自動作成タイトル文字DataGridView.NewRowIndex).Cells(0)
+        t.IT_0800_自動作成タイトル文字BindingNavigatorSaveItem.PerformClick()
+        t.deeps_dataDataSet.IT_0800_自動作成タイトル文字.Last(Function(r) r.ID < 0).追加文字 = "＜キーワード＞の続き"
+        t.IT_0800_自動作成タイトル文字BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"＜キーワード＞の新しい話", "＜キーワード＞の続き"}, Column(Env.Sql("SELECT 追加文字 FROM IT_0800_自動作成タイトル文字 ORDER BY ID"), "追加文字"))
 
         Dim s As 自動挿入文章 = MyProject.Forms.自動挿入文章
         Env.Sql("INSERT INTO IT_0900_自動挿入文章 (挿入文) VALUES (?)", "＜キーワード＞です。")
