@@ -1,13 +1,14 @@
 Public Class 投稿先
 
     Private Sub IT_0600_投稿先BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IT_0600_投稿先BindingNavigatorSaveItem.Click
-        ' Any failing step is skipped and the next one still runs.
+        ' A failing step is shown, and the next one still runs.
         On Error Resume Next
         ' Validate and EndEdit push pending control edits into the current row; without them
         ' UpdateAll would miss that edit.
         Me.Validate()
         Me.IT_0600_投稿先BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.deeps_dataDataSet)
+        If Err.Number <> 0 Then MsgBox(Err.Description)
         main.FC_MakeLKubun()
 
     End Sub

@@ -24,8 +24,11 @@ Public Class 投稿結果
     記事作成.strSQL = "DELETE * From IT_1000_投稿ログ"
 
     objCommand.CommandText = 記事作成.strSQL
-    objCommand.ExecuteNonQuery() 'SQL実行
-    objConnection.Close()
+    Try
+      objCommand.ExecuteNonQuery() 'SQL実行
+    Finally
+      objConnection.Close()
+    End Try
 
     ' The DELETE bypasses the dataset, so refill; ClearBeforeFill is True, so the grid then shows
     ' the emptied log.

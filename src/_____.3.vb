@@ -9,6 +9,7 @@ Public Class 投稿先一覧
         Me.Validate()
         Me.IT_0600_投稿先BindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Me.deeps_dataDataSet)
+        If Err.Number <> 0 Then MsgBox(Err.Description)
         main.FC_MakeLKubun()
         Exit Sub
     End Sub
@@ -112,6 +113,7 @@ Public Class 投稿先一覧
 
         Catch ex As Exception
 
+            Cnn.Close()
             MsgBox("インポートに失敗しました。" + ex.Message, MsgBoxStyle.Information)
 
             Exit Sub

@@ -8,9 +8,8 @@ Public Class オプション
         Me.Validate()
         Me.IT_0500_オプションBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.deeps_dataDataSet)
-        ' Every step above runs even if an earlier one fails; error 5 and no error stay silent,
-        ' any other error is shown.
-        If Not Err.Number = 5 And Not Err.Number = 0 Then
+        ' Every step above runs even if an earlier one fails; any error is shown.
+        If Not Err.Number = 0 Then
             MsgBox(Err.Description)
         End If
     End Sub

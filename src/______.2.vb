@@ -33,6 +33,8 @@ Public Class ユーザー認証
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             con.Close()
+            MsgBox("エラー:" & ex.Message, MsgBoxStyle.Information)
+            Exit Sub
         End Try
         con.Close()
 

@@ -15,9 +15,9 @@ Public Class リンクサイト
         Me.Validate()
         Me.IT_2000_サイトBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.deeps_dataDataSet)
-        ' Resume Next lets errors 5 and 0 pass silently; any other error is shown, and the
-        ' category list below is refreshed even after a failed save.
-        If Not Err.Number = 5 And Not Err.Number = 0 Then
+        ' Resume Next lets every step run; any error is shown, and the category list below is
+        ' refreshed even after a failed save.
+        If Not Err.Number = 0 Then
             MsgBox(Err.Description)
         End If
 
@@ -112,6 +112,7 @@ Public Class リンクサイト
 
             Next i
         Catch ex As Exception
+            Main_Conn.Close()
             MsgBox("インポートに失敗しました", MsgBoxStyle.Information)
             Exit Sub
         End Try

@@ -6,8 +6,8 @@ Public Class 自動挿入文章
         Me.Validate()
         Me.IT_0900_自動挿入文章BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.deeps_dataDataSet)
-        ' Errors numbered 5 are suppressed; any other shows its description.
-        If Err.Number <> 5 And Err.Number <> 0 Then
+        ' Any error shows its description.
+        If Err.Number <> 0 Then
             MsgBox(Err.Description)
         End If
         focus1.Focus()

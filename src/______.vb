@@ -97,8 +97,9 @@ Module ダウンロード
             Next
         Catch
             Console.WriteLine(strSQL)
-            ' Any failure stops the import. In lmode 1 the wait window is closed before the
-            ' message.
+            ' Any failure stops the import and returns -1. In lmode 1 the wait window is closed
+            ' before the message.
+            MC_ApexDw = -1
             If lmode = 1 Then
                 ret = KC_LWait("", 0, 0, 0)
                 MsgBox("インポートに失敗しました", vbInformation, Nothing)

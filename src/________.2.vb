@@ -5,9 +5,8 @@ Public Class 記事テンプレート
         Me.Validate()
         Me.IT_0700_記事テンプレートBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.deeps_dataDataSet)
-        ' Errors other than 0 and 5 are shown. Error 5 is dropped silently, and the refresh below
-        ' still runs even if UpdateAll failed.
-        If Err.Number <> 5 And Err.Number <> 0 Then MsgBox(Err.Description)
+        ' Any error is shown, and the refresh below still runs even if UpdateAll failed.
+        If Err.Number <> 0 Then MsgBox(Err.Description)
         main.記事テンプレート更新()
     End Sub
 

@@ -5,9 +5,8 @@ Public Class 自動作成タイトル
         Me.Validate()
         Me.IT_0800_自動作成タイトル文字BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.deeps_dataDataSet)
-        ' Error 5 and success show no message; any other error is shown, and the remaining steps
-        ' still run.
-        If Err.Number <> 5 And Err.Number <> 0 Then MsgBox(Err.Description)
+        ' Success shows no message; any error is shown, and the remaining steps still run.
+        If Err.Number <> 0 Then MsgBox(Err.Description)
         ' focus1 is zero-width, so this only moves focus off the grid.
         focus1.Focus()
     End Sub

@@ -1,10 +1,11 @@
-' Stand-in for the blog services and DMM: the outside servers the program talks to, for tries and tests.
-' It does their work on its own small data (accounts.txt, dmm.txt beside web.exe) and keeps posts in memory:
+' Stand-in for the blog services, DMM and duga.jp: the outside servers the program talks to, for tries and tests.
+' It does their work on its own small data (accounts.txt, dmm.txt, duga.txt beside web.exe) and keeps posts in memory:
 '   POST (any path but an Atom one)   XML-RPC metaWeblog.newPost: checks login, keeps the post, answers its id or a fault
 '   POST …/blog/LOGIN/article         Atom with X-WSSE: checks the digest, keeps the entry, 201 or 401
 '   GET  /posts                       every post it kept, in order (UTF-8 text)
 '   GET  www.dmm.co.jp/search/=/searchstr=KEY/…   the search page (EUC-JP)
 '   GET  www.dmm.co.jp/mono/dvd/-/detail/=/cid=ID/…   an item page (EUC-JP)
+'   GET  duga.jp/products.csv          the product list (duga.txt as Shift_JIS CSV)
 ' Usage: mono web.exe PORT [PID]   (reach it as http://127.0.0.1:PORT/… or through http_proxy=http://127.0.0.1:PORT;
 '        with PID it ends by itself once that process, e.g. a test run, is gone)
 Imports System.Net
@@ -123,6 +124,12 @@ Module Program
             DmmSearch(ctx, HttpUtility.UrlDecode(key, Utf8))
         ElseIf host = "www.dmm.co.jp" AndAlso Regex.IsMatch(p, "^/mono/dvd/-/detail/=/cid=[^/]+/") Then
             DmmItem(ctx, Regex.Match(p, "cid=([^/]+)/").Groups(1).Value)
+        ElseIf host = "duga.jp" AndAlso p = "/products.csv" Then
+            Dim csv As New StringBuilder()
+            For Each f In ReadData(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "duga.txt"))
+                csv.Append(String.Join(",", Array.ConvertAll(f, Function(v) """" & v.Replace("""", """""") & """")) & vbCrLf)
+            Next
+            Answer(ctx, 200, "text/csv; charset=Shift_JIS", Encoding.GetEncoding("shift_jis").GetBytes(csv.ToString()))
         Else
             Answer(ctx, 404, "text/plain; charset=utf-8", Utf8.GetBytes("not found"))
         End If

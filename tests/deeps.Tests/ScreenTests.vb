@@ -215,6 +215,61 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub SavesTheDatabaseRefusesSayWhyAndKeepTheEdits()
+        Env.Sql("INSERT INTO IT_0600_投稿先 (区分, 名称) VALUES (?, ?)", "A", "blog1")
+        Env.Sql("INSERT INTO IT_2000_サイト (区分, URL) VALUES (?, ?)", "L", "http://l/")
+        Env.Sql("INSERT INTO IT_0700_記事テンプレート (名称, 記事設定) VALUES (?, ?)", "t", "本文")
+        Env.Sql("INSERT INTO IT_0900_自動挿入文章 (挿入文) VALUES (?)", "文")
+        For Each table As String In {"IT_0600_投稿先", "IT_2000_サイト", "IT_0700_記事テンプレート", "IT_0800_自動作成タイトル文字", "IT_0900_自動挿入文章", "IT_0500_オプション", "USYS_T01_パスワード"}
+            For Each action As String In {"INSERT", "UPDATE", "DELETE"}
+                Env.Sql("CREATE TRIGGER [refuse " & table & action & "] BEFORE " & action & " ON " & table & " BEGIN SELECT RAISE(ABORT, '書き込めません'); END")
+            Next
+        Next
+        Using answer As New Env.Answer()
+            Dim target As 投稿先 = MyProject.Forms.投稿先
+            target.Show()
+            Env.Type(target.名称TextBox, "blog1改")
+            target.IT_0600_投稿先BindingNavigatorSaveItem.PerformClick()
+            Dim list As 投稿先一覧 = MyProject.Forms.投稿先一覧
+            list.Show()
+            list.IT_0600_投稿先DataGridView.Rows(0).Cells(1).Value = "blog1改"
+            list.IT_0600_投稿先BindingNavigatorSaveItem.PerformClick()
+            Dim sites As リンクサイト = MyProject.Forms.リンクサイト
+            sites.Show()
+            sites.IT_2000_サイトDataGridView.Rows(0).Cells(1).Value = "http://l2/"
+            sites.IT_2000_サイトBindingNavigatorSaveItem.PerformClick()
+            Dim template As 記事テンプレート = MyProject.Forms.記事テンプレート
+            template.Show()
+            Env.Type(template.txt_kiji, "本文改")
+            template.IT_0700_記事テンプレートBindingNavigatorSaveItem.PerformClick()
+            Dim titles As 自動作成タイトル = MyProject.Forms.自動作成タイトル
+            titles.Show()
+            TypeNewRow(titles.IT_0800_自動作成タイトル文字DataGridView, 0, "＜キーワード＞の話")
+            titles.IT_0800_自動作成タイトル文字BindingNavigatorSaveItem.PerformClick()
+            Dim sentences As 自動挿入文章 = MyProject.Forms.自動挿入文章
+            sentences.Show()
+            sentences.BindingNavigatorDeleteItem.PerformClick()
+            sentences.IT_0900_自動挿入文章BindingNavigatorSaveItem.PerformClick()
+            Dim options As オプション = MyProject.Forms.オプション
+            options.Show()
+            Env.Type(options.エディタ, "/usr/bin/ed")
+            options.IT_0500_オプションBindingNavigatorSaveItem.PerformClick()
+            ' ユーザー認証 stays open, so that OK can be clicked again.
+            Dim user As ユーザー認証 = MyProject.Forms.ユーザー認証
+            user.Show()
+            user.ユーザー名.Text = "山田"
+            user.btn_ok.PerformClick()
+            Assert.True(user.Visible)
+            Assert.Equal(8, answer.Texts.Count)
+            Assert.All(answer.Texts, Sub(t) Assert.Contains("書き込めません", t))
+        End Using
+        ' The refused edits are still pending, so a save goes through once the database takes it.
+        Env.Sql("DROP TRIGGER [refuse IT_0700_記事テンプレートUPDATE]")
+        MyProject.Forms.記事テンプレート.IT_0700_記事テンプレートBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("本文改", Env.Sql("SELECT 記事設定 FROM IT_0700_記事テンプレート").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub 投稿結果ListsTheLogWithNamesAndDeletesIt()
         Env.Sql("INSERT INTO IT_0600_投稿先 (名称) VALUES (?)", "ブログ一")
         Env.Sql("INSERT INTO IT_1000_投稿ログ (投稿先ID, 投稿日時, 投稿状態) VALUES (1, ?, ?)", "2026/12/14 07:05:03", "成功")

@@ -102,4 +102,19 @@ Public Class WebTests
         Assert.Equal("雪の温泉宿をめぐる旅。<br>湯けむりの夜。", 記事作成.dmm_desc(0))
     End Sub
 
+    <Fact>
+    Public Sub ApexDownloadReplacesTheProductsAndReportsAFailedImport()
+        Env.NewDatabase()
+        Env.StartWeb()
+        Env.Sql("INSERT INTO IT_4000_アペックス作品 (商品ID) VALUES (?)", "old")
+        Assert.Equal(0L, ダウンロード.MC_ApexDw(0))
+        Dim products As DataTable = Env.Sql("SELECT 商品ID, タイトル, 価格, 商品URL FROM IT_4000_アペックス作品 ORDER BY rowid")
+        Assert.Equal({"d001", "春の庭園めぐり", "1980", "http://duga.jp/ppv/d001/"}, products.Rows(0).ItemArray)
+        Assert.Equal({"d002", "秋の渓谷, 紅葉編", "2480", "http://duga.jp/ppv/d002/"}, products.Rows(1).ItemArray)
+        Assert.Equal(2, products.Rows.Count)
+        ' An insert the database refuses stops the import, and the caller learns of it.
+        Env.Sql("CREATE TRIGGER refuse BEFORE INSERT ON IT_4000_アペックス作品 BEGIN SELECT RAISE(ABORT, '書き込めません'); END")
+        Assert.Equal(-1L, ダウンロード.MC_ApexDw(0))
+    End Sub
+
 End Class
