@@ -85,6 +85,7 @@ Module 共通
                 Exit For
             End If
         Next tbl
+        cat.ActiveConnection.Close()
         cat = Nothing
     End Function
 
@@ -216,7 +217,7 @@ Module 共通
                     tmp_txt = ""
                 End If
                 f = True
-            ElseIf (s = ">") Then
+            ElseIf (s = ">") And f Then
                 tmp_txt = ""
                 f = False
             Else

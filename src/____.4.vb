@@ -145,6 +145,7 @@ Module 記事作成
         If ntos(wReader("アカウント")) <> "" Then
             accountID = wReader("アカウント")
         Else
+            wconn.Close()
             HC_ChieGet = -1
             Exit Function
         End If
@@ -209,6 +210,7 @@ Module 記事作成
                 End If
             End If
         Loop
+        reader.Close()
         'ウェブサイトからではなく情報が取得できているかをチェック
 
         AV_sorce_str = ""
@@ -245,6 +247,7 @@ Module 記事作成
         HC_ChieGet = 0
         Exit Function
 ERR_HC_ChieGet:
+        reader.Close()
         HC_ChieGet = -1
     End Function
 
@@ -264,6 +267,7 @@ ERR_HC_ChieGet:
         If ntos(wReader("アカウント")) <> "" Then
             ap = wReader("アカウント")
         Else
+            wconn.Close()
             HC_FujisanGet = -1
             Exit Function
         End If
@@ -331,6 +335,7 @@ ERR_HC_ChieGet:
                 End If
             End If
         Loop
+        reader.Close()
         'ウェブサイトからではなく情報が取得できているかをチェック
 
         AV_sorce_str = ""
@@ -368,6 +373,7 @@ ERR_HC_ChieGet:
         HC_FujisanGet = 0
         Exit Function
 ERR_HC_FujisanGet:
+        reader.Close()
         HC_FujisanGet = -1
     End Function
 
@@ -392,11 +398,11 @@ ERR_HC_FujisanGet:
             If reader.NodeType = XmlNodeType.Element Then
                 If reader.Name = "Description" Then
                     ldesc = reader.ReadString()
-                    reader.Close()
                     Exit Do
                 End If
             End If
         Loop
+        reader.Close()
         HC_FujisanDesc = ldesc
     End Function
 
@@ -466,6 +472,7 @@ ERR_HC_FujisanGet:
             End If
 
         Loop
+        reader.Close()
 
         'ウェブサイトからではなく情報が取得できているかをチェック
 
@@ -494,6 +501,7 @@ ERR_HC_FujisanGet:
 
         Return 0
 ERR_HC_GetNews:
+        If Not reader Is Nothing Then reader.Close()
         Return -1
     End Function
 
@@ -609,6 +617,7 @@ ERR_HC_GetNews:
                 End If
             End If
         Loop
+        reader.Close()
         'ウェブサイトからではなく情報が取得できているかをチェック
 
         AV_sorce_str = ""
@@ -643,6 +652,7 @@ ERR_HC_GetNews:
         HC_GetOsiete = 0
         Exit Function
 ERR_HC_GetOsiete:
+        If Not reader Is Nothing Then reader.Close()
         HC_GetOsiete = -1
     End Function
 
@@ -757,6 +767,7 @@ ERR_HC_GetOsiete:
                     Exit Do
                 End If
             Loop
+            reader.Close()
 
         End If
 
@@ -854,6 +865,7 @@ ERR_HC_GetBlog:
         If ntos(wReader("アカウント")) <> "" Then
             onAid = wReader("アカウント")
         Else
+            wconn.Close()
             HC_GetOnacle = -1
             Exit Function
         End If
@@ -931,6 +943,7 @@ ERR_HC_GetBlog:
                 Exit Do
             End If
         Loop
+        reader.Close()
 
         'ウェブサイトからではなく情報が取得できているかをチェック
 
@@ -964,6 +977,7 @@ ERR_HC_GetBlog:
         Next i
         Return 0
 ERR_HC_GetOnacle:
+        reader.Close()
         Return -1
     End Function
 
@@ -1149,6 +1163,7 @@ ERR_HC_GetOnacle:
         If ntos(wReader("アカウント")) <> "" Then
             accountID = wReader("アカウント")
         Else
+            wconn.Close()
             HC_GetApex = -1
             Exit Function
         End If
@@ -1486,6 +1501,7 @@ ERR_HC_GetOnacle:
                 Exit Do
             End If
         Loop
+        reader.Close()
         'ウェブサイトからではなく情報が取得できているかをチェック
         AV_sorce_str = ""
 
@@ -1516,6 +1532,7 @@ ERR_HC_GetOnacle:
 
         Return 0
 ERR_HC_GetBlog_US:
+        reader.Close()
         Return -1
     End Function
 
@@ -1595,6 +1612,7 @@ ERR_HC_GetBlog_US:
                 Exit Do
             End If
         Loop
+        reader.Close()
         AV_sorce_str = ""
         If l = 0 Then
             HC_GetYoutube = -1
@@ -1639,6 +1657,7 @@ ERR_HC_GetBlog_US:
 
         Return 0
 ERR_HC_GetYoutube:
+        reader.Close()
         Return -1
     End Function
     Public Function HC_SrcRakuten(ByVal skey As String, ByVal ikensu As Integer) As Long
@@ -1691,6 +1710,7 @@ ERR_HC_GetYoutube:
         If ntos(wReader("アカウント")) <> "" Then
             rakDevID = wReader("アカウント")
         Else
+            wconn.Close()
             HC_SrcRakuten = -1
             Exit Function
         End If
@@ -1707,6 +1727,7 @@ ERR_HC_GetYoutube:
         If ntos(wReader("アカウント")) <> "" Then
             rakAfID = wReader("アカウント")
         Else
+            wconn.Close()
             HC_SrcRakuten = -1
             Exit Function
         End If
@@ -1785,6 +1806,7 @@ ERR_HC_GetYoutube:
                 End If
             End If
         Loop
+        reader.Close()
 
         AV_sorce_str = ""
         If ListCnt = 0 Then
@@ -1823,6 +1845,7 @@ ERR_HC_GetYoutube:
         Exit Function
 
 Err_HC_SrcRaku:
+        reader.Close()
         HC_SrcRakuten = -1
     End Function
     Public Function HC_SrcAmazon(ByVal skey As String, ByVal ikensu As Integer) As Long
@@ -1875,6 +1898,7 @@ Err_HC_SrcRaku:
         If ntos(wReader("アカウント")) <> "" Then
             amzAssociateTag = wReader("アカウント")
         Else
+            wconn.Close()
             HC_SrcAmazon = -1
             Exit Function
         End If
@@ -1892,6 +1916,7 @@ Err_HC_SrcRaku:
         If ntos(wReader("アカウント")) <> "" Then
             amzAccesskey = wReader("アカウント")
         Else
+            wconn.Close()
             HC_SrcAmazon = -1
             Exit Function
         End If
@@ -1922,6 +1947,7 @@ Err_HC_SrcRaku:
         If ntos(wReader("アカウント")) <> "" Then
             amzScretkey = wReader("アカウント")
         Else
+            wconn.Close()
             HC_SrcAmazon = -1
             Exit Function
         End If
@@ -2126,6 +2152,7 @@ Err_HC_SrcRaku:
                 End If
             End If
         Loop
+        reader.Close()
         'ウェブサイトからではなく情報が取得できているかをチェック
 
         AV_sorce_str = ""
@@ -2164,6 +2191,7 @@ Err_HC_SrcRaku:
 
         Return 0
 Err_HC_SrcAma:
+        reader.Close()
         Return -1
     End Function
     ''' <summary>
@@ -2240,6 +2268,7 @@ Err_HC_SrcAma:
         If ntos(wReader("アカウント")) <> "" Then
             amzAid = wReader("アカウント")
         Else
+            wconn.Close()
             HC_SrcAmazonUS = -1
             Exit Function
         End If
@@ -2256,6 +2285,7 @@ Err_HC_SrcAma:
         If ntos(wReader("アカウント")) <> "" Then
             amzAid2 = wReader("アカウント")
         Else
+            wconn.Close()
             HC_SrcAmazonUS = -1
             Exit Function
         End If
@@ -2289,7 +2319,8 @@ Err_HC_SrcAma:
             amzScretkey = wReader("アカウント")
         Else
             MsgBox("Amazon_USシークレットキーが設定されていません。", vbInformation)
-
+            wconn.Close()
+            HC_SrcAmazonUS = -1
             Exit Function
         End If
 
@@ -2464,6 +2495,7 @@ Err_HC_SrcAma:
                 End If
             End If
         Loop
+        reader.Close()
         'ウェブサイトからではなく情報が取得できているかをチェック
 
         AV_sorce_str = ""
@@ -2500,6 +2532,7 @@ Err_HC_SrcAma:
 
         Return 0
 Err_HC_SrcAma:
+        reader.Close()
         Return -1
     End Function
 
@@ -2539,6 +2572,7 @@ Err_HC_SrcAma:
         If ntos(wReader("キーワード")) = "" Then
             HC_MakeKiji = -1
             AV_autoTitle = ""
+            wconn.Close()
             Exit Function
         Else
             ' Keywords are one per line, at most 5000. Blank lines are skipped, and full-width
@@ -2673,6 +2707,7 @@ Err_HC_SrcAma:
 
             ' Converts line breaks brought in by the inserted texts.
             AV_autoKiji = Replace(AV_autoKiji, vbCrLf, "<br />")
+            wconn.Close()
 
         End If
 
@@ -2764,6 +2799,7 @@ Err_HC_SrcAma:
         If ntos(wReader("アカウント")) <> "" Then
             AV_DMMID = wReader("アカウント")
         Else
+            wconn.Close()
             HC_GetDMM = -1
             Exit Function
         End If
@@ -2915,6 +2951,10 @@ Err_HC_SrcAma:
         ''++20090509 バグによる回避:書式がＤＢにないため追加
         '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
 
+        ' No more items are shown than were found.
+        If ikensu > ip Then
+            ikensu = ip
+        End If
         For ilp = 0 To ikensu - 1
             ' One extra page request per shown item. It fills the image, description and performer
             ' slots at that index.

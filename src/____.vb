@@ -37,7 +37,10 @@ Module シナリオ
             oleExclDa.Dispose()
             oleExclDS.Dispose()
             'レコードがなかったら終了。
-            If lRecCnt = 0 Then Exit Function
+            If lRecCnt = 0 Then
+                AV_sinario = ""
+                Exit Function
+            End If
             'レコードが100レコードを超えれば100件ごとのグループから選ぶ
             If lRecCnt <= 100 Then
                 strSQL = "Select * From ST_1100_記事"
@@ -132,8 +135,11 @@ Module シナリオ
             strSQL = "UPDATE IT_0600_投稿先 SET IT_0600_投稿先.シナリオNo=" & nextno & " WHERE ID=" & tID
             oleExclCm.Connection = oleExclCn
             oleExclCm.CommandText = strSQL
-            oleExclCm.ExecuteNonQuery()                     ''SQL文発行
-            oleExclCn.Close()
+            Try
+                oleExclCm.ExecuteNonQuery()                     ''SQL文発行
+            Finally
+                oleExclCn.Close()
+            End Try
             oleExclCn.Dispose()
             oleExclCm.Dispose()
             Exit Function

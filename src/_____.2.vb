@@ -22,8 +22,8 @@ Module リンク作成
     '********************************************************
     Public Function HC_MakeLink(ByVal lkubun As String, _
                         ByVal lkensu As Integer) As Object
-        ' Row indices already picked. The entry after the last pick is set to -1, and there are
-        ' 101 slots.
+        ' Row indices already picked. The entry after the last pick is set to -1, and there is a
+        ' slot for each link asked for and one for that -1.
         Dim granum() As Long
         granum = New Long(100) {}
         Dim strBranum As String
@@ -81,6 +81,8 @@ Module リンク作成
         linkney = ds.Tables("IT_2000_サイトcnt").Rows(0).Item("IDcnt")
         da.Dispose()
         ds.Dispose()
+        ' The fill below opens and closes the connection by itself.
+        cnc.Close()
         If linkney = 0 Then
             Return 0
         Else
@@ -129,12 +131,13 @@ Module リンク作成
                     granum_idx = 0
                     blknum = ds.Tables("IT_2000_サイト").Rows.Count
 
+                    ReDim granum(randosu)
                     granum(0) = -1
 
 L200:
                     Randomize()
                     brndno = Int(blknum * Rnd())
-                    For i = 0 To randosu - 1
+                    For i = 0 To granum_idx - 1
                         ocnt = ocnt + 1
                         ' ocnt counts comparisons across all retries. Past 10000 the duplicate
                         ' check stops and the current pick is kept, so retrying cannot go on
@@ -156,7 +159,9 @@ L200:
                     strURL = ds.Tables("IT_2000_サイト").Rows(brndno).Item("URL")
                     strNAME = ds.Tables("IT_2000_サイト").Rows(brndno).Item("タイトル")
 
-                    ' The title is used both as the tooltip and as the link text.
+                    ' The title is used both as the tooltip and as the link text, both HTML-encoded.
+                    strURL = System.Web.HttpUtility.HtmlEncode(strURL)
+                    strNAME = System.Web.HttpUtility.HtmlEncode(strNAME)
                     strBranum = strBranum & "<A href=""" & strURL & """ target=""_blank"" title=""" & strNAME & """>" & strNAME & "</A><BR>"
 
                     granum_idx = granum_idx + 1

@@ -48,6 +48,8 @@ Module xmlrpc
         da.Fill(ds, "IT_0600_投稿先")
 
         Dim endnum As Long = ds.Tables("IT_0600_投稿先").Rows.Count
+        ' One slot for each blog that may fail.
+        ReDim SecError(endnum)
         Dim msg As String = ""
         Dim tensaki As Long = 1
         Dim hosoku As String
@@ -73,6 +75,7 @@ Module xmlrpc
                     If Atompost(ds.Tables("IT_0600_投稿先").Rows(i)("エンドポイント"), ds.Tables("IT_0600_投稿先").Rows(i)("ログインID"), ds.Tables("IT_0600_投稿先").Rows(i)("パスワード"), "", main.txt_title.Text, Replace(main.txt_kiji.Text, vbCrLf, "<BR>"), 1) = 0 Then
                         kusozero = kusozero + 1
                     Else
+                        SecError(errnum) = ds.Tables("IT_0600_投稿先").Rows(i)("名称")
                         errnum = errnum + 1
                     End If
                 Else
@@ -104,8 +107,8 @@ Module xmlrpc
 
         If errnum > 0 Then
             Dim errlist As String = ""
-            For i = 0 To errnum
-                errlist = vbCrLf & errlist & SecError(i)
+            For i = 0 To errnum - 1
+                errlist = errlist & vbCrLf & SecError(i)
             Next
             MsgBox("失敗したブログ " & errlist, MsgBoxStyle.Information)
         End If
@@ -207,45 +210,51 @@ Module xmlrpc
 ' Every row reaches this point, including skipped and failed ones, so each one gets a log entry
 ' and a new 予定日時.
 HC_Next:
-            ''予定日時の更新
-            strSQL = ""
-            If secStatus = "" Then
-                If postOK > 0 Then
-                    secStatus = "成功"
-                Else
-                    secStatus = "失敗"
+            ' A failure here, such as an empty 投稿間隔 that leaves the row unscheduled, is counted on
+            ' the target like a failed post, and the round goes on to the next row.
+            Try
+                ''予定日時の更新
+                strSQL = ""
+                If secStatus = "" Then
+                    If postOK > 0 Then
+                        secStatus = "成功"
+                    Else
+                        secStatus = "失敗"
+                    End If
                 End If
-            End If
 
-            '投稿ログを更新
-            strSQL = strSQL & "Insert Into IT_1000_投稿ログ (投稿先ID, 投稿日時, 投稿状態) Values (" & ds.Tables("IT_0600_投稿先").Rows(i)("ID") & ", '" & Format(Now, "yyyy/MM/dd HH:mm:ss") & "', '" & secStatus & "')"
-            cm.Connection = cn
-            cm.CommandText = strSQL
-            cm.ExecuteNonQuery()
+                '投稿ログを更新
+                strSQL = strSQL & "Insert Into IT_1000_投稿ログ (投稿先ID, 投稿日時, 投稿状態) Values (" & ds.Tables("IT_0600_投稿先").Rows(i)("ID") & ", '" & Format(Now, "yyyy/MM/dd HH:mm:ss") & "', '" & secStatus & "')"
+                cm.Connection = cn
+                cm.CommandText = strSQL
+                cm.ExecuteNonQuery()
 
-            '投稿時間をずらす rundoの設定分をずらす。
-            Randomize()
-            Dim killtime As Integer
-            ' Int(60 * Rnd()) gives 0 to 59. Values below 29 become 0 to -28, the rest become 0 to
-            ' 30, so the offset is -28 to +30 minutes.
-            killtime = Int(60 * Rnd())
-            If killtime < 29 Then
-                killtime = killtime * (-1)
-            Else
-                killtime = killtime - 29
-            End If
+                '投稿時間をずらす rundoの設定分をずらす。
+                Randomize()
+                Dim killtime As Integer
+                ' Int(60 * Rnd()) gives 0 to 59. Values below 29 become 0 to -28, the rest become 0 to
+                ' 30, so the offset is -28 to +30 minutes.
+                killtime = Int(60 * Rnd())
+                If killtime < 29 Then
+                    killtime = killtime * (-1)
+                Else
+                    killtime = killtime - 29
+                End If
 
 
-            ' 投稿間隔 is taken in hours. For example, an interval of 2 gives 120 minutes plus the
-            ' offset, so the next post falls 92 to 150 minutes from now.
-            idx = (ds.Tables("IT_0600_投稿先").Rows(i)("投稿間隔") * 60) + killtime
-            Dim x As Date
-            x = DateAdd(DateInterval.Minute, idx, Now)
-            strSQL = "UPDATE IT_0600_投稿先 SET IT_0600_投稿先.予定日時='" & Format(x, "yyyy/MM/dd HH:mm:ss") & "'"
-            strSQL = strSQL & " WHERE ID=" & ds.Tables("IT_0600_投稿先").Rows(i)("ID")
-            cm.Connection = cn
-            cm.CommandText = strSQL
-            cm.ExecuteNonQuery()
+                ' 投稿間隔 is taken in hours. For example, an interval of 2 gives 120 minutes plus the
+                ' offset, so the next post falls 92 to 150 minutes from now.
+                idx = (ds.Tables("IT_0600_投稿先").Rows(i)("投稿間隔") * 60) + killtime
+                Dim x As Date
+                x = DateAdd(DateInterval.Minute, idx, Now)
+                strSQL = "UPDATE IT_0600_投稿先 SET IT_0600_投稿先.予定日時='" & Format(x, "yyyy/MM/dd HH:mm:ss") & "'"
+                strSQL = strSQL & " WHERE ID=" & ds.Tables("IT_0600_投稿先").Rows(i)("ID")
+                cm.Connection = cn
+                cm.CommandText = strSQL
+                cm.ExecuteNonQuery()
+            Catch
+                Call MC_UpdateErrnum(ds.Tables("IT_0600_投稿先").Rows(i)("ID"))
+            End Try
 
             ' Both counters are reset per row, so the status logged for the next row reflects only
             ' that row.
@@ -406,7 +415,7 @@ HC_Next:
         Dim randstr As String
         Dim enc_nounce As String
         randstr = MakeNonce()
-        Dim created As String = System.DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ssZ")
+        Dim created As String = System.DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ssZ")
         Dim sha1 As New System.Security.Cryptography.SHA1Managed
         enc_nounce = Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(randstr))
         strResult = String.Format("UsernameToken Username=""{0}"", " + _
@@ -423,7 +432,7 @@ HC_Next:
         Dim dig As String
 
         Dim sha1 As New System.Security.Cryptography.SHA1CryptoServiceProvider()
-        Dim created As String = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ssZ")
+        Dim created As String = DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ssZ")
         ' ランダム文字列（nonceの生成に利用） 
         randstr = MakeNonce()
         ' WSSE Digestを生成 
@@ -493,7 +502,7 @@ HC_Next:
         Dim sha1 As New System.Security.Cryptography.SHA1CryptoServiceProvider
 
         'ランダム文字列（nonceの生成に利用） 
-        created = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ssZ")
+        created = DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ssZ")
         randstr = MakeNonce()
 
         ' WSSE Digestを生成 

@@ -64,7 +64,7 @@ Public Class PostTests
         Using answer As New Env.Answer()
             Post(answer)
             Assert.Equal("投稿完了しました。成功：2件　失敗：1件", answer.Texts(0))
-            Assert.Equal("失敗したブログ " & vbCrLf & vbCrLf & "誤り", answer.Texts(1))
+            Assert.Equal("失敗したブログ " & vbCrLf & "誤り", answer.Texts(1))
         End Using
         Assert.True(Arrived("alice", "一行目<BR>二行目"))
         Assert.True(Arrived("bob", "一行目<BR>二行目"))
@@ -118,17 +118,20 @@ Public Class PostTests
         Target("A", "誤り", "WordPress", "bob", "wrong", columns, 1, "2020/01/01 00:00:00", True, 2, "山")
         Target("A", "語なし", "WordPress", "alice", "secret1", columns, 1, "2020/01/01 00:00:00", True, 2, Nothing)
         Target("A", "予定前", "WordPress", "alice", "secret1", columns, 1, "2099/01/01 00:00:00", True, 2, "空")
+        ' No interval: the post goes out and is logged, and the round still ends.
+        Target("A", "間隔なし", "WordPress", "alice", "secret1", columns, 1, "2020/01/01 00:00:00", True, Nothing, "森")
         Dim started As Date = Now
         ' The main window starts the 10-minute timer, whose first round runs at once.
         m.Show()
         Dim log As DataTable = Nothing
         For i As Integer = 1 To 200
             log = Env.Sql("SELECT 名称, 投稿状態 FROM IQ_1000_投稿結果 ORDER BY 投稿先ID")
-            If log.Rows.Count = 4 Then Exit For
+            If log.Rows.Count = 5 AndAlso Not xmlrpc.AV_sfg Then Exit For
             Application.DoEvents()
             Threading.Thread.Sleep(50)
         Next
-        Assert.Equal({"成功先|成功", "ライブ|成功", "誤り|失敗", "語なし|キーワード設定無しのためスキップ"}, log.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1)))
+        Assert.Equal({"成功先|成功", "ライブ|成功", "誤り|失敗", "語なし|キーワード設定無しのためスキップ", "間隔なし|成功"}, log.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "|" & r(1)))
+        Assert.False(xmlrpc.AV_sfg)
         Assert.Contains("account: alice" & vbLf & "title: " & title & "海" & vbLf & "本文" & vbLf, Env.Posts())
         Assert.Contains("account: bob" & vbLf & "title: " & title & "川" & vbLf & "本文" & vbLf, Env.Posts())
         Dim targets As DataTable = Env.Sql("SELECT 予定日時, エラー回数 FROM IT_0600_投稿先 ORDER BY ID")
@@ -137,7 +140,7 @@ Public Class PostTests
             Dim due As Date = Date.Parse(targets.Rows(i)(0))
             Assert.InRange(due, started.AddMinutes(90), Now.AddMinutes(151))
         Next
-        Assert.Equal({"", "", "1", ""}, targets.Rows.Cast(Of DataRow).Take(4).Select(Function(r) r(1).ToString()))
+        Assert.Equal({"", "", "1", "", "", "1"}, targets.Rows.Cast(Of DataRow).Select(Function(r) r(1).ToString()))
         Assert.Equal("2099/01/01 00:00:00", targets.Rows(4)(0))
     End Sub
 

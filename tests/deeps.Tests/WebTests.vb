@@ -69,6 +69,19 @@ Public Class WebTests
         Dim one As String = "[夏の海辺 ドライブ日記|" & Item1 & "]"
         Dim two As String = "[夏の山歩き|http://www.dmm.co.jp/mono/dvd/-/detail/=/cid=xyz003/aff-001]"
         Assert.Contains(記事作成.AV_sorce_str, {one & "<br clear=""all"">" & two, two & "<br clear=""all"">" & one})
+        ' Asked for more than it found, it shows what it found.
+        Assert.Equal(0L, 記事作成.HC_GetDMM("夏の", 3, "all"))
+        Assert.Contains(記事作成.AV_sorce_str, {one & "<br clear=""all"">" & two, two & "<br clear=""all"">" & one})
+    End Sub
+
+    <Fact>
+    Public Sub AmazonUSSearchFailsWithoutItsSecretKey()
+        Env.NewDatabase()
+        Env.Sql("UPDATE IT_0100_WEBサービスアカウント SET アカウント=? WHERE サービス名 IN (?, ?)", "key", "Amazon_US", "Amazon_USアクセスキー")
+        Using answer As New Env.Answer()
+            Assert.Equal(-1L, 記事作成.HC_SrcAmazonUS("本", 1))
+            Assert.Equal({"Amazon_USシークレットキーが設定されていません。"}, answer.Texts)
+        End Using
     End Sub
 
     <Fact>
