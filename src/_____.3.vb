@@ -146,9 +146,11 @@ Public Class 投稿先一覧
         記事作成.strSQL = "Delete * From IT_0600_投稿先"
 
         Dbo.CommandText = 記事作成.strSQL
-        Dbo.ExecuteNonQuery()
-
-        Cnn.Close()
+        Try
+            Dbo.ExecuteNonQuery()
+        Finally
+            Cnn.Close()
+        End Try
         Dbo.Dispose()
 
         Me.IT_0600_投稿先TableAdapter.Fill(Me.deeps_dataDataSet.IT_0600_投稿先)

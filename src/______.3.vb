@@ -148,9 +148,11 @@ Public Class リンクサイト
         cmd.CommandText = 記事作成.strSQL
         ' This deletes directly in the database, bypassing the dataset, so unsaved grid edits are
         ' lost when the Fill below reloads.
-        cmd.ExecuteNonQuery()
-
-        Main_Conn.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            Main_Conn.Close()
+        End Try
 
         'データの保存と表の再表示
         cmd.Dispose()
