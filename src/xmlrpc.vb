@@ -13,7 +13,7 @@ Module xmlrpc
         Dim ds As System.Data.DataSet
 
         Dim SecError() As String
-        Dim kusozero As Long = 0
+        Dim postOK As Long = 0
         Dim errnum As Long = 0
         ReDim SecError(100)
 
@@ -35,7 +35,6 @@ Module xmlrpc
             strSQL = "Select * From IT_0600_投稿先 Where ID=?"
         End If
 
-        da = New System.Data.OleDb.OleDbDataAdapter()
         da = New System.Data.OleDb.OleDbDataAdapter(strSQL, cn)
         If main.RadioButton1.Checked = True Then
             ' OleDb binds "?" placeholders by position, so only one parameter is added.
@@ -50,7 +49,6 @@ Module xmlrpc
         Dim endnum As Long = ds.Tables("IT_0600_投稿先").Rows.Count
         ' One slot for each blog that may fail.
         ReDim SecError(endnum)
-        Dim msg As String = ""
         Dim tensaki As Long = 1
         Dim hosoku As String
         Dim i As Long
@@ -73,7 +71,7 @@ Module xmlrpc
 
                 If ds.Tables("IT_0600_投稿先").Rows(i)("ブログサービス") = "ライブドア" Then
                     If Atompost(ds.Tables("IT_0600_投稿先").Rows(i)("エンドポイント"), ds.Tables("IT_0600_投稿先").Rows(i)("ログインID"), ds.Tables("IT_0600_投稿先").Rows(i)("パスワード"), "", main.txt_title.Text, Replace(main.txt_kiji.Text, vbCrLf, "<BR>"), 1) = 0 Then
-                        kusozero = kusozero + 1
+                        postOK = postOK + 1
                     Else
                         SecError(errnum) = ds.Tables("IT_0600_投稿先").Rows(i)("名称")
                         errnum = errnum + 1
@@ -88,7 +86,7 @@ Module xmlrpc
                     publication.description = Replace(main.txt_kiji.Text, vbCrLf, "<BR>")
                     publication.title = main.txt_title.Text
                     hosoku = client.newPost(ntos(ds.Tables("IT_0600_投稿先").Rows(i)("ブログID")), ds.Tables("IT_0600_投稿先").Rows(i)("ログインID"), ds.Tables("IT_0600_投稿先").Rows(i)("パスワード"), publication, True).ToString
-                    kusozero = kusozero + 1
+                    postOK = postOK + 1
                 End If
             Catch
                 SecError(errnum) = ds.Tables("IT_0600_投稿先").Rows(i)("名称")
@@ -103,7 +101,7 @@ Module xmlrpc
 
         ret = KC_LWait("", 0, 0, 0)
 
-        MsgBox("投稿完了しました。" & "成功：" & kusozero & "件" & "　失敗：" & errnum & "件", MsgBoxStyle.Information)
+        MsgBox("投稿完了しました。" & "成功：" & postOK & "件" & "　失敗：" & errnum & "件", MsgBoxStyle.Information)
 
         If errnum > 0 Then
             Dim errlist As String = ""
@@ -125,11 +123,9 @@ Module xmlrpc
         Dim ds As System.Data.DataSet
 
         Dim SecError() As String
-        Dim kusozero As Long = 0
         Dim errnum As Long = 0
         ReDim SecError(100)
         Dim secStatus As String
-        Dim smozi As String = ""
         ' Stays True while the scheduled run is in progress and is reset at the end.
         AV_sfg = True
         System.Net.ServicePointManager.Expect100Continue = False
@@ -147,15 +143,12 @@ Module xmlrpc
         'SQL設定
         strSQL = "Select * From IT_0600_投稿先 WHERE 予定日時 Is Not Null And 自動投稿=true And 予定日時<=#" & Now & "#"
 
-        da = New System.Data.OleDb.OleDbDataAdapter()
         da = New System.Data.OleDb.OleDbDataAdapter(strSQL, cn)
 
         ds = New System.Data.DataSet
         da.Fill(ds, "IT_0600_投稿先")
 
         Dim endnum As Long = ds.Tables("IT_0600_投稿先").Rows.Count                 '件数
-        Dim msg As String = ""
-        Dim tensaki As Long = 1
         Dim hosoku As String
 
         Dim i As Long
@@ -288,7 +281,6 @@ HC_Next:
         strSQL = "Select * From IT_0600_投稿先 Where ID=" & sID
         Dim da As System.Data.OleDb.OleDbDataAdapter
 
-        da = New System.Data.OleDb.OleDbDataAdapter()
         da = New System.Data.OleDb.OleDbDataAdapter(strSQL, cn)
 
         Dim ds As System.Data.DataSet
@@ -296,10 +288,7 @@ HC_Next:
         da.Fill(ds, "IT_0600_投稿先")
 
         Dim hosoku As String = ""
-        Dim i As Long
-        i = 1
         Try
-            i = i + 1
             My.Application.DoEvents()
 
             ' If no row has this ID, Rows(0) throws and the Catch shows the error.
@@ -354,7 +343,6 @@ HC_Next:
     End Function
 
     Function Atompost(ByVal endpnt As String, ByVal username As String, ByVal password As String, ByVal BlogID As String, ByVal stitle As String, ByVal sdesc As String, ByVal lmode As Long) As Long
-        Dim buffer As String = ""
         Dim wsseheader As String
         If lmode = 0 Then
             wsseheader = GetWsseHeader(username, password)
@@ -362,11 +350,11 @@ HC_Next:
             wsseheader = GetWsseHeader2(username, password)
         End If
 
-        Dim strXml As String = "<?xml version=""1.0"" encoding=""utf-8""?>" + Chr(13) + Chr(10) _
-        + "<entry xmlns=""http://purl.org/atom/ns#"" xmlns:app=""http://www.w3.org/2007/app#"" xmlns:mt=""http://www.movabletype.org/atom/ns#"">" + Chr(13) + Chr(10) _
-        + "<title>" + System.Web.HttpUtility.HtmlEncode(stitle) + "</title>" + Chr(13) + Chr(10) _
-        + "<content type=""application/xhtml+xml"">" & Chr(13) & Chr(10) + System.Web.HttpUtility.HtmlEncode(sdesc) _
-        + "</content>" + Chr(13) + Chr(10) _
+        Dim strXml As String = "<?xml version=""1.0"" encoding=""utf-8""?>" + vbCrLf _
+        + "<entry xmlns=""http://purl.org/atom/ns#"" xmlns:app=""http://www.w3.org/2007/app#"" xmlns:mt=""http://www.movabletype.org/atom/ns#"">" + vbCrLf _
+        + "<title>" + System.Web.HttpUtility.HtmlEncode(stitle) + "</title>" + vbCrLf _
+        + "<content type=""application/xhtml+xml"">" & vbCrLf + System.Web.HttpUtility.HtmlEncode(sdesc) _
+        + "</content>" + vbCrLf _
         + "</entry>"
         Dim postData As Byte() = System.Text.Encoding.UTF8.GetBytes(strXml)
         Dim url As String
@@ -416,7 +404,6 @@ HC_Next:
         Dim enc_nounce As String
         randstr = MakeNonce()
         Dim created As String = System.DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ssZ")
-        Dim sha1 As New System.Security.Cryptography.SHA1Managed
         enc_nounce = Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(randstr))
         strResult = String.Format("UsernameToken Username=""{0}"", " + _
                    "PasswordDigest=""{1}"", " + _
@@ -523,7 +510,6 @@ HC_Next:
         stream.Write(postData, 0, postData.Length)
         stream.Close()
         Dim wres As System.Net.HttpWebResponse = Nothing
-        Dim xmldBody As New System.Xml.XmlDocument()
         Try
             wres = CType(wreq.GetResponse(), System.Net.HttpWebResponse)
         Catch ex As Exception

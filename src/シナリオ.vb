@@ -9,7 +9,7 @@ Module シナリオ
     ''' Results go out through AV_sinario and AV_autoTitle rather than the return value.
     ''' </summary>
     Function HC_MakeSinario(ByVal tID As Long, ByVal sID As Long, ByVal srnd As Boolean, ByVal stitle As Boolean, ByVal sno As Long, ByVal srenzoku As Boolean) As Long
-        Dim oleExclDa As OleDbDataAdapter = New OleDbDataAdapter
+        Dim oleExclDa As OleDbDataAdapter
         Dim oleExclDS As DataSet = New DataSet
         Dim oleExclCn As OleDbConnection
         Dim oleExclCm As OleDbCommand

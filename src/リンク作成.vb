@@ -61,7 +61,6 @@ Module リンク作成
         End Select
 
         Dim da As System.Data.OleDb.OleDbDataAdapter
-        da = New System.Data.OleDb.OleDbDataAdapter
 
         Dim ds As System.Data.DataSet
         ds = New System.Data.DataSet

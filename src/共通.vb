@@ -1,5 +1,4 @@
-Imports ADOX.Catalog
-Imports Microsoft.Win32 'レジストリ操作をする時　要　2～3行目
+Imports Microsoft.Win32 'レジストリ操作をする時　要　1～2行目
 Imports System.IO
 
 

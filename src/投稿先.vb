@@ -20,8 +20,7 @@ Public Class 投稿先
         strSQL = "Select 区分 From IT_0600_投稿先 GROUP BY 区分 ORDER BY 区分"
         Dim cnFrom As New OleDb.OleDbConnection
         cnFrom.ConnectionString = My.Settings.deeps_dataConnectionString
-        Dim adapter As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
-        adapter = New OleDb.OleDbDataAdapter(strSQL, cnFrom)
+        Dim adapter As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strSQL, cnFrom)
         Dim DS As New DataSet
         Dim myDataTable As DataTable
         adapter.Fill(DS, "IT_0600_投稿先")
@@ -50,8 +49,7 @@ Public Class 投稿先
 
         Dim cnFrom As New OleDb.OleDbConnection
         cnFrom.ConnectionString = My.Settings.deeps_dataConnectionString
-        Dim adapter As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
-        adapter = New OleDb.OleDbDataAdapter(strSQL, cnFrom)
+        Dim adapter As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strSQL, cnFrom)
         adapter.SelectCommand.Parameters.AddWithValue("@ID", ブログサービスComboBox.SelectedValue)
         Dim DS As New DataSet
         adapter.Fill(DS, "IT_0200_ブログサービス")

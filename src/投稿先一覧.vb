@@ -201,8 +201,6 @@ Public Class 投稿先一覧
           "IT_0600_投稿先.リンク区分, IT_0600_投稿先.リンク件数, IT_0600_投稿先.自動投稿, " & _
           "IT_0600_投稿先.邦洋区分 FROM IT_0600_投稿先;"
 
-        daX = New OleDbDataAdapter
-
         daX = New OleDbDataAdapter(記事作成.strSQL, cnX)
 
         dsX = New DataSet

@@ -150,13 +150,13 @@ Module 記事作成
             Exit Function
         End If
 
-        Dim wconn2 As New OleDbCommand()
-        wconn2.Connection = wconn
+        Dim wcmd2 As New OleDbCommand()
+        wcmd2.Connection = wconn
         strSQL = "Select * From IT_0500_オプション"
-        wconn2.CommandText = strSQL
+        wcmd2.CommandText = strSQL
         Dim wReader2 As OleDbDataReader
 
-        wReader2 = wconn2.ExecuteReader()
+        wReader2 = wcmd2.ExecuteReader()
         wReader2.Read()
         AV_ChieStyle = ntos(wReader2("知恵袋スタイル"))
         wconn.Close()
@@ -273,13 +273,13 @@ ERR_HC_ChieGet:
         End If
 
 
-        Dim wconn2 As New OleDbCommand()
-        wconn2.Connection = wconn
+        Dim wcmd2 As New OleDbCommand()
+        wcmd2.Connection = wconn
         strSQL = "Select * From IT_0500_オプション"
-        wconn2.CommandText = strSQL
+        wcmd2.CommandText = strSQL
         Dim wReader2 As OleDbDataReader
 
-        wReader2 = wconn2.ExecuteReader()
+        wReader2 = wcmd2.ExecuteReader()
         wReader2.Read()
         AV_FujiStyle = ntos(wReader2("Fujisanスタイル"))
         wconn.Close()
@@ -384,8 +384,6 @@ ERR_HC_FujisanGet:
     Public Function HC_FujisanDesc(ByVal scode As String)
         Dim ldesc As Object
         ldesc = 0
-
-        Dim utf8 As Encoding = Encoding.GetEncoding("utf-8")
 
         Dim reader As XmlTextReader
         Dim url As String
@@ -523,9 +521,7 @@ ERR_HC_GetNews:
         End If
 
         strSQL = "Select * From IT_0900_自動挿入文章" & wstr
-        Dim dataAdapter As New OleDbDataAdapter()
-
-        dataAdapter = New OleDbDataAdapter(strSQL, wcnn)
+        Dim dataAdapter As New OleDbDataAdapter(strSQL, wcnn)
         Dim data As New DataSet()
         dataAdapter.Fill(data, "IT_0900_自動挿入文章")
         Dim cnt As Integer
@@ -570,8 +566,8 @@ ERR_HC_GetNews:
         If lmode = 0 Then
             'OKWave
             url = "http://oshiete.goo.ne.jp/search/search.php?status=select&MT="
-            Dim enc_sjis As Encoding = Encoding.GetEncoding("euc-jp")
-            url = url + System.Web.HttpUtility.UrlEncode(skey, enc_sjis)
+            Dim enc_euc As Encoding = Encoding.GetEncoding("euc-jp")
+            url = url + System.Web.HttpUtility.UrlEncode(skey, enc_euc)
             url = url + "&mt_opt=a&qatype=qa&sr=date&ct_select=0&ct0=&ct1=&ct2=&st=all&tf=all&dc=30&fr=1&rss=1"
         ElseIf lmode = 1 Then
             Dim enc_utf8 As Encoding = Encoding.GetEncoding("utf-8")
@@ -590,7 +586,6 @@ ERR_HC_GetNews:
         Dim reader As XmlTextReader
         Dim ListCnt As Integer
         Dim ListStart As Integer
-        Dim ListCnt2 As Integer
         On Error GoTo ERR_HC_GetOsiete
         reader = New XmlTextReader(url)
         j = 0
@@ -657,7 +652,6 @@ ERR_HC_GetOsiete:
     End Function
 
     Public Function HC_GetBlog(ByVal lmode As Long, ByVal skey As String, ByVal ikensu As Integer) As Long
-        Dim i As Integer
         Dim j As Long
         Dim url As String
         url = ""
@@ -716,7 +710,7 @@ ERR_HC_GetOsiete:
             On Error GoTo ERR_HC_GetBlog
             Dim senddata As String
             senddata = HC_Getxml(url, 0)
-            Dim li1, li2 As Integer
+            Dim li1 As Integer
             li1 = 1
             lCnt = 0
             Do
@@ -811,7 +805,7 @@ ERR_HC_GetBlog:
         ' Lets the form process pending messages before the blocking request. Other UI events can
         ' therefore run in the middle of a build.
         Application.DoEvents()
-        Dim url As String, senddata As String, enc As System.Text.Encoding
+        Dim senddata As String, enc As System.Text.Encoding
         Dim myHttpWebRequest As System.Net.HttpWebRequest = CType(WebRequest.Create(surl), HttpWebRequest)
         Dim myHttpWebResponse As System.Net.HttpWebResponse = CType(myHttpWebRequest.GetResponse(), HttpWebResponse)
         ' lmode picks the page encoding: 0 Shift-JIS, 1 EUC-JP, 2 UTF-8.
@@ -845,7 +839,6 @@ ERR_HC_GetBlog:
         Dim i As Integer
         Dim ListCnt As Integer
         Dim ListStart As Integer
-        Dim ListCnt2 As Integer
         Dim j As Long
         Dim url As String
         url = ""
@@ -900,7 +893,6 @@ ERR_HC_GetBlog:
         Dim jwork As Integer
 
         Dim i1 As Integer
-        Dim utf8 As System.Text.Encoding = Encoding.GetEncoding("shift_jis")
         url = "http://www.onacle.tv/podcast/rss.rdf"
         url = url & "?a_aid=" & onAid
         url = url & "&a_bid=229"
@@ -982,10 +974,8 @@ ERR_HC_GetOnacle:
     End Function
 
     Public Function HC_GetAsg(ByVal skey As String, ByVal ikensu As Integer) As Long
-        Dim i As Integer
-        Dim i1, i2, i3, i4 As Integer
+        Dim i1, i3, i4 As Integer
         Dim lp As Long
-        Dim listCnt As Integer
         Dim ListCnt2 As Long
         Dim listStart As Integer
         Dim listCnt3 As Integer
@@ -1022,10 +1012,10 @@ ERR_HC_GetOnacle:
             lp = lp + 1
         Loop Until lp > 99
 
-        ' The query is encoded and the page decoded as EUC-JP, whatever the variable is called.
-        Dim enc_utf8 As Encoding = Encoding.GetEncoding("euc-jp")
+        ' The query is encoded and the page decoded as EUC-JP.
+        Dim enc_euc As Encoding = Encoding.GetEncoding("euc-jp")
         url = "http://search.asg.to/search?q="
-        url = url + System.Web.HttpUtility.UrlEncode(skey, enc_utf8)
+        url = url + System.Web.HttpUtility.UrlEncode(skey, enc_euc)
 
         Dim mywebrequest As System.Net.HttpWebRequest
 
@@ -1034,7 +1024,7 @@ ERR_HC_GetOnacle:
         Dim myHttpWebResponse As System.Net.HttpWebResponse = mywebrequest.GetResponse()
 
         Dim myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
-        Dim mySr As New IO.StreamReader(myStream, enc_utf8)
+        Dim mySr As New IO.StreamReader(myStream, enc_euc)
         Dim resdata As String
         resdata = ""
         lp = 0
@@ -1103,7 +1093,7 @@ ERR_HC_GetOnacle:
     ''' </summary>
     Public Function HC_SetAsg(ByVal ino As Long, ByVal sstr As String) As Long
 
-        Dim i1, i2, il As Integer
+        Dim i1, i2 As Integer
         Dim i3 As Long
         i1 = InStr(sstr, "?mcd=")
         If i1 = 0 Then
@@ -1134,7 +1124,6 @@ ERR_HC_GetOnacle:
         [cStr] = ""
 
         Dim keywd(100) As String
-        Dim jKywd(100) As String
 
         Dim i1 As Integer
         Dim i2 As Integer
@@ -1173,13 +1162,13 @@ ERR_HC_GetOnacle:
         '===============================================
         wconn.Close()
 
-        Dim wconn2 As New OleDbCommand()
-        wconn2.Connection = wconn
+        Dim wcmd2 As New OleDbCommand()
+        wcmd2.Connection = wconn
         strSQL = "Select * From IT_0500_オプション"
-        wconn2.CommandText = strSQL
+        wcmd2.CommandText = strSQL
         Dim wReader2 As OleDbDataReader
         wconn.Open()
-        wReader2 = wconn2.ExecuteReader()
+        wReader2 = wcmd2.ExecuteReader()
         wReader2.Read()
         AV_ApexStyle = ntos(wReader2("アペックススタイル"))
         wconn.Close()
@@ -1294,9 +1283,8 @@ ERR_HC_GetOnacle:
 
         strSQL = "Select * From IT_4000_アペックス作品 Where " & wstr
 
-        Dim wDataAdapter As New OleDbDataAdapter()
         ' Fill opens the closed connection itself and closes it again.
-        wDataAdapter = New OleDbDataAdapter(strSQL, wconn)
+        Dim wDataAdapter As New OleDbDataAdapter(strSQL, wconn)
         ' Every failure in this function raises to the caller, since it has no error handler.
         For i = 0 To wParams.Count - 1
             wDataAdapter.SelectCommand.Parameters.AddWithValue("p" & i, wParams(i))
@@ -1383,7 +1371,7 @@ ERR_HC_GetOnacle:
         wData.Tables("IT_4000_アペックス作品").Clear()
         wDataAdapter.Dispose()
         wData.Dispose()
-        wconn2.Dispose()
+        wcmd2.Dispose()
         wconn.Dispose()
 
 
@@ -1395,7 +1383,7 @@ ERR_HC_GetOnacle:
         Dim cnt As Integer
         Dim str As String
 
-        Dim utf8 As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
+        Dim sjis As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
 
         Dim mywebrequest As System.Net.HttpWebRequest
 
@@ -1404,7 +1392,7 @@ ERR_HC_GetOnacle:
         Dim myHttpWebResponse As System.Net.HttpWebResponse = mywebrequest.GetResponse()
 
         Dim myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
-        Dim mySr As New IO.StreamReader(myStream, utf8)
+        Dim mySr As New IO.StreamReader(myStream, sjis)
         Dim resdata As String
         resdata = ""
         Do While mySr.Peek() >= 0
@@ -1538,8 +1526,6 @@ ERR_HC_GetBlog_US:
 
     Public Function HC_GetYoutube(ByVal skey As String, ByVal ssize As String) As Long
         Dim url As String
-        Dim iwid As String
-        Dim ihig As String
 
         '=============================================
         'RSS変換形式取得
@@ -1667,8 +1653,6 @@ ERR_HC_GetYoutube:
         Dim ListCnt As Integer
         Dim ListCnt2 As Integer
 
-        Dim i1 As Integer
-        Dim i2 As Integer
         Dim wstr As String
 
         Dim j As Long
@@ -1852,7 +1836,6 @@ Err_HC_SrcRaku:
 
         Dim i As Integer
         Dim rndno As Integer
-        Dim ListCnt As Integer
         Dim i1 As Integer
 
         Dim j As Long
@@ -1958,12 +1941,6 @@ Err_HC_SrcRaku:
 
         Dim dtNowGMT As DateTime = DateTime.UtcNow
 
-        Dim today As String
-
-        Dim params_sort As String()
-        Dim Scwork As String
-        Dim str As String
-
         ' The parameters are listed in ordinal order of their names (AWSAccessKeyId before
         ' AssociateTag because 'W' sorts before 's'). The signature is computed over the query
         ' exactly as joined below, so a new parameter has to go in at its sorted place, not at the
@@ -1982,11 +1959,8 @@ Err_HC_SrcRaku:
                                 "Version=2009-03-31"}
 
 
-        Dim lstr As String
-
         'AWSアクセスキーをはじめとするパラメーターを取得、加工します
         '-------------------------------------------------------------------------------------------------
-        Dim paramComparer As StringComparer = StringComparer.Ordinal
         Dim orderbyParams As String = ""
 
         For Each Param As String In aStr
@@ -2222,7 +2196,6 @@ Err_HC_SrcAma:
         'Amazon.comサーチ
         Dim i As Integer
         Dim rndno As Integer
-        Dim ListCnt As Integer
         Dim i1 As Integer
 
         Dim j As Long
@@ -2260,13 +2233,13 @@ Err_HC_SrcAma:
         wcmd.Connection = wconn
         wcmd.CommandText = strSQL
 
-        Dim amzAid As String
+        Dim amzAssociateTag As String
         wconn.Open()
         Dim wReader As OleDbDataReader
         wReader = wcmd.ExecuteReader()
         wReader.Read()
         If ntos(wReader("アカウント")) <> "" Then
-            amzAid = wReader("アカウント")
+            amzAssociateTag = wReader("アカウント")
         Else
             wconn.Close()
             HC_SrcAmazonUS = -1
@@ -2281,9 +2254,9 @@ Err_HC_SrcAma:
         wReader = wcmd.ExecuteReader()
         wReader.Read()
 
-        Dim amzAid2 As String
+        Dim amzAccesskey As String
         If ntos(wReader("アカウント")) <> "" Then
-            amzAid2 = wReader("アカウント")
+            amzAccesskey = wReader("アカウント")
         Else
             wconn.Close()
             HC_SrcAmazonUS = -1
@@ -2329,14 +2302,9 @@ Err_HC_SrcAma:
         Dim utf8 As Encoding = Encoding.GetEncoding("utf-8")
 
         Dim dtNowGMT As DateTime = DateTime.UtcNow
-        Dim today As String
 
-        Dim params_sort As String()
-        Dim Scwork As String
-        Dim str As String
-
-        Dim aStr As String() = {"AWSAccessKeyId=" & amzAid2,
-                                "AssociateTag=" & amzAid,
+        Dim aStr As String() = {"AWSAccessKeyId=" & amzAccesskey,
+                                "AssociateTag=" & amzAssociateTag,
                                 "ContentType=" & PercentEncodeRfc3986("text/xml"),
                                 "IsValid=True",
                                 "ItemPage=1",
@@ -2348,11 +2316,8 @@ Err_HC_SrcAma:
                                 "Timestamp=" & Format(dtNowGMT, "yyyy-MM-dd") & "T" & PercentEncodeRfc3986(Format(dtNowGMT, "HH:mm:ss")) & "Z",
                                 "Version=2009-03-31"}
 
-        Dim lstr As String
-
         'AWSアクセスキーをはじめとするパラメーターを取得、加工します
         '-------------------------------------------------------------------------------------------------
-        Dim paramComparer As StringComparer = StringComparer.Ordinal
         Dim orderbyParams As String = ""
 
         For Each Param As String In aStr
@@ -2542,9 +2507,8 @@ Err_HC_SrcAma:
     ''' </summary>
     Public Function HC_MakeKiji(ByVal bID As Long) As Long
 
-        Dim i, j, k, l, m, n As Integer
+        Dim i, j, k, l As Integer
         Dim oReader As System.IO.StringReader
-        Dim str As String
 
         '===============================================
         'DB接続
@@ -2609,9 +2573,7 @@ Err_HC_SrcAma:
 
             strSQL = "Select * From IT_0800_自動作成タイトル文字" & wstr
 
-            Dim dataAdapter As New OleDbDataAdapter()
-
-            dataAdapter = New OleDbDataAdapter(strSQL, wconn)
+            Dim dataAdapter As New OleDbDataAdapter(strSQL, wconn)
             Dim data As New DataSet()
             dataAdapter.Fill(data, "IT_0800_自動作成タイトル文字")
 
@@ -2721,8 +2683,6 @@ Err_HC_SrcAma:
 
         Dim fileNum As Object
         Dim kStr As String
-        Dim AV, lStr As String
-        Dim wTitle As String
         Dim wHTML As String
 
         If Len(main.txt_kiji.Text) > 0 Then
@@ -2732,22 +2692,18 @@ Err_HC_SrcAma:
             ' Output mode replaces any earlier kiji.htm.
             FileOpen(fileNum, kStr, OpenMode.Output)
 
-            AV = vbCrLf
-            lStr = Chr(34)
-
             wHTML = ""
-            wHTML = wHTML & "<!DOCTYPE HTML PUBLIC " & lStr & "-//W3C//DTD HTML 4.01 Transitional//EN" & lStr & ">" & AV
-            wHTML = wHTML & "<html>" & AV
-            wHTML = wHTML & "<head>" & AV
-            wHTML = wHTML & "<meta http-equiv=" & lStr & "Content-Type" & lStr & " content=" & lStr & "text/html; charset=Shift_JIS" & lStr & ">" & AV
-            wHTML = wHTML & "<meta http-equiv=" & lStr & "Content-Style-Type" & lStr & " content=" & lStr & "text/css" & lStr & ">" & AV
-            wHTML = wHTML & "<title></title>" & AV
-            wHTML = wHTML & "</head>" & AV
-            wHTML = wHTML & "<body>" & AV
-            wTitle = main.txt_kiji.Text
-            wHTML = wHTML & AV & wTitle & AV
-            wHTML = wHTML & "</body>" & AV
-            wHTML = wHTML & "</html>" & AV
+            wHTML = wHTML & "<!DOCTYPE HTML PUBLIC " & Chr(34) & "-//W3C//DTD HTML 4.01 Transitional//EN" & Chr(34) & ">" & vbCrLf
+            wHTML = wHTML & "<html>" & vbCrLf
+            wHTML = wHTML & "<head>" & vbCrLf
+            wHTML = wHTML & "<meta http-equiv=" & Chr(34) & "Content-Type" & Chr(34) & " content=" & Chr(34) & "text/html; charset=Shift_JIS" & Chr(34) & ">" & vbCrLf
+            wHTML = wHTML & "<meta http-equiv=" & Chr(34) & "Content-Style-Type" & Chr(34) & " content=" & Chr(34) & "text/css" & Chr(34) & ">" & vbCrLf
+            wHTML = wHTML & "<title></title>" & vbCrLf
+            wHTML = wHTML & "</head>" & vbCrLf
+            wHTML = wHTML & "<body>" & vbCrLf
+            wHTML = wHTML & vbCrLf & main.txt_kiji.Text & vbCrLf
+            wHTML = wHTML & "</body>" & vbCrLf
+            wHTML = wHTML & "</html>" & vbCrLf
 
             PrintLine(fileNum, wHTML)
             FileClose(fileNum)
@@ -2766,11 +2722,8 @@ Err_HC_SrcAma:
             Exit Function
         End If
 
-        Dim i, j, k As Integer
         Dim ip As Long
         Dim lp As Long
-        Dim clplink As String
-        Dim work As String
         Dim work2 As Integer
         'DB----------------------------------------------------------
         Dim rArray() As Integer
@@ -2827,8 +2780,6 @@ Err_HC_SrcAma:
 
         AV_sorce_str = ""
         ip = 0
-        Dim hw As String
-        Dim sw As Boolean = True
 
         lp = 0
         Do
@@ -2840,8 +2791,6 @@ Err_HC_SrcAma:
             dmm_desc(lp) = ""
             lp = lp + 1
         Loop Until lp > 99
-        On Error GoTo ERR_SrcDMM
-        Dim xtxtBox As String
         ' Half-width spaces become full-width before encoding, so multi-word keywords go to the
         ' search as one string.
         skey = Replace(skey, " ", "　")
@@ -2991,7 +2940,6 @@ ERR_SrcDMM:
         Dim retstr As String
         Dim senddata As String
         Dim senddata2 As String
-        Dim url As String
         retstr = ""
         i1 = 1
         ' Adding 10 skips `<img src="`. The image URL then runs to the next quote.
@@ -3127,8 +3075,7 @@ ERR_GetDMMDesc:
         'Select文の記述
         strSQL = "Select * From IT_0600_投稿先 Where ID=" & sID
 
-        Dim dataAdapter As New OleDbDataAdapter()
-        dataAdapter = New OleDbDataAdapter(strSQL, wcnn)
+        Dim dataAdapter As New OleDbDataAdapter(strSQL, wcnn)
 
         Dim data As New DataSet()
         dataAdapter.Fill(data, "IT_0600_投稿先")
