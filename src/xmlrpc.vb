@@ -328,18 +328,18 @@ HC_Next:
 
     End Sub
     Function AtomXML(ByVal Title As String, ByVal Body As String)
-        Dim UTF8 As String = "<?xml version=""1.0"" encoding=""UTF-8""?>"
+        Dim strXml As String = "<?xml version=""1.0"" encoding=""UTF-8""?>"
         ' Here is a sample entry xml used to post to LiveDoor blog 
-        UTF8 = UTF8 & "<entry xmlns=""http://purl.org/atom/ns#"" xmlns:dc=""http://purl.org/dc/elements/1.1/"">"
+        strXml = strXml & "<entry xmlns=""http://purl.org/atom/ns#"" xmlns:dc=""http://purl.org/dc/elements/1.1/"">"
         ' Title is inserted without escaping, so it must already be valid XML text.
-        UTF8 = UTF8 & "<title>" & Title & "</title>"
-        UTF8 = UTF8 & "<content type=""text/html"" mode=""escaped"">"
+        strXml = strXml & "<title>" & Title & "</title>"
+        strXml = strXml & "<content type=""text/html"" mode=""escaped"">"
         ' The body goes in a CDATA section, so a body containing "]]>" would end the section
         ' early.
-        UTF8 = UTF8 & "<![CDATA[" & Body & "]]>"
-        UTF8 = UTF8 & "</content>"
-        UTF8 = UTF8 & "</entry>"
-        AtomXML = UTF8
+        strXml = strXml & "<![CDATA[" & Body & "]]>"
+        strXml = strXml & "</content>"
+        strXml = strXml & "</entry>"
+        AtomXML = strXml
     End Function
 
     Function Atompost(ByVal endpnt As String, ByVal username As String, ByVal password As String, ByVal BlogID As String, ByVal stitle As String, ByVal sdesc As String, ByVal lmode As Long) As Long

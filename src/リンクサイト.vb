@@ -70,10 +70,10 @@ Public Class リンクサイト
         main_provider = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
                         "Data Source=" & strDirectory & "\;" & _
                         "Extended Properties=" & Chr(34) & "text;HDR=No;FMT=Delimited" & Chr(34)
-        Dim excelConn As OleDbConnection = _
+        Dim csvConn As OleDbConnection = _
           New OleDbConnection(main_provider)
         Dim strSelect As String = "SELECT * FROM [" & importdb & "]"
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(strSelect, excelConn)
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter(strSelect, csvConn)
         Dim dt As DataTable = New DataTable()
         da.Fill(dt)
 

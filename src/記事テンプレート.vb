@@ -19,7 +19,6 @@ Public Class 記事テンプレート
         Dim moji, moji0 As String
         Dim i0, i1 As Integer
         moji0 = txt_kiji.Text
-        moji = txt_kiji.SelectedText
         moji = "＜自動挿入文章＞"
         i0 = txt_kiji.SelectionStart
         ' Selected text is replaced, not kept. i1 is the 1-based Mid index just past the
@@ -40,7 +39,6 @@ Public Class 記事テンプレート
         Dim moji, moji0 As String
         Dim i0, i1 As Integer
         moji0 = txt_kiji.Text
-        moji = txt_kiji.SelectedText
         moji = "＜リンク＞"
         i0 = txt_kiji.SelectionStart
         i1 = txt_kiji.SelectionStart + txt_kiji.SelectionLength + 1
@@ -57,7 +55,6 @@ Public Class 記事テンプレート
         Dim moji, moji0 As String
         Dim i0, i1 As Integer
         moji0 = txt_kiji.Text
-        moji = txt_kiji.SelectedText
         ' Value 3 gives "＜DMM%3%＞".
         moji = "＜DMM%" & dmm_num.Value & "%＞"
         i0 = txt_kiji.SelectionStart
